@@ -916,6 +916,2122 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set { _CheckBox16 = value; }
         }
+
+        internal virtual global::System.Windows.Forms.Label Label1
+        {
+            get { return _Label1; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Label1 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.ComboBox ComboBox1
+        {
+            get { return _ComboBox1; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = ComboBox1_SelectedIndexChanged;
+                global::System.Windows.Forms.ComboBox control = _ComboBox1;
+                if (control != null)
+                {
+                    control.SelectedIndexChanged -= value2;
+                }
+                _ComboBox1 = value;
+                control = _ComboBox1;
+                if (control != null)
+                {
+                    control.SelectedIndexChanged += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.TabControl TabControl1
+        {
+            get { return _TabControl1; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = TabControl1_Click;
+                global::System.Windows.Forms.TabControlEventHandler value3 = TabControl1_Deselected;
+                global::System.Windows.Forms.TabControl control = _TabControl1;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                    control.Deselected -= value3;
+                }
+                _TabControl1 = value;
+                control = _TabControl1;
+                if (control != null)
+                {
+                    control.Click += value2;
+                    control.Deselected += value3;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.GroupBox GroupBox11
+        {
+            get { return _GroupBox11; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _GroupBox11 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.CheckBox CheckBox2
+        {
+            get { return _CheckBox2; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _CheckBox2 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.GroupBox GroupBox8
+        {
+            get { return _GroupBox8; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = GroupBox8_Enter;
+                global::System.Windows.Forms.GroupBox control = _GroupBox8;
+                if (control != null)
+                {
+                    control.Enter -= value2;
+                }
+                _GroupBox8 = value;
+                control = _GroupBox8;
+                if (control != null)
+                {
+                    control.Enter += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.TextBox TextBox24
+        {
+            get { return _TextBox24; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _TextBox24 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.GroupBox GroupBox1
+        {
+            get { return _GroupBox1; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _GroupBox1 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.CheckBox CheckBox1
+        {
+            get { return _CheckBox1; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = CheckBox1_CheckedChanged;
+                global::System.Windows.Forms.CheckBox control = _CheckBox1;
+                if (control != null)
+                {
+                    control.CheckedChanged -= value2;
+                }
+                _CheckBox1 = value;
+                control = _CheckBox1;
+                if (control != null)
+                {
+                    control.CheckedChanged += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.GroupBox GroupBox2
+        {
+            get { return _GroupBox2; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _GroupBox2 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.TextBox TextBox17
+        {
+            get { return _TextBox17; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = TextBox17_TextChanged;
+                global::System.Windows.Forms.TextBox control = _TextBox17;
+                if (control != null)
+                {
+                    control.TextChanged -= value2;
+                }
+                _TextBox17 = value;
+                control = _TextBox17;
+                if (control != null)
+                {
+                    control.TextChanged += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.GroupBox GroupBox3
+        {
+            get { return _GroupBox3; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _GroupBox3 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.TextBox TextBox18
+        {
+            get { return _TextBox18; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _TextBox18 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.GroupBox GroupBox4
+        {
+            get { return _GroupBox4; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _GroupBox4 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.TextBox TextBox19
+        {
+            get { return _TextBox19; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _TextBox19 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.TextBox TextBox20
+        {
+            get { return _TextBox20; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _TextBox20 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.CheckBox CheckBox3
+        {
+            get { return _CheckBox3; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = CheckBox3_CheckedChanged;
+                global::System.Windows.Forms.CheckBox control = _CheckBox3;
+                if (control != null)
+                {
+                    control.CheckedChanged -= value2;
+                }
+                _CheckBox3 = value;
+                control = _CheckBox3;
+                if (control != null)
+                {
+                    control.CheckedChanged += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.GroupBox GroupBox9
+        {
+            get { return _GroupBox9; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _GroupBox9 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.TextBox TextBox23
+        {
+            get { return _TextBox23; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _TextBox23 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.GroupBox GroupBox10
+        {
+            get { return _GroupBox10; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _GroupBox10 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.TextBox TextBox25
+        {
+            get { return _TextBox25; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _TextBox25 = value; }
+        }
+
+        internal virtual Superlistbox Superlistbox7
+        {
+            get { return _Superlistbox7; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.Windows.Forms.ScrollEventHandler value2 = Superlistbox7_Scroll;
+                global::System.EventHandler value3 = Superlistbox7_SelectedIndexChanged;
+                Superlistbox control = _Superlistbox7;
+                if (control != null)
+                {
+                    control.Scroll -= value2;
+                    control.SelectedIndexChanged -= value3;
+                }
+                _Superlistbox7 = value;
+                control = _Superlistbox7;
+                if (control != null)
+                {
+                    control.Scroll += value2;
+                    control.SelectedIndexChanged += value3;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.CheckBox CheckBox29
+        {
+            get { return _CheckBox29; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _CheckBox29 = value; }
+        }
+
+        internal virtual Superlistbox Superlistbox8
+        {
+            get { return _Superlistbox8; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.Windows.Forms.ScrollEventHandler value2 = Superlistbox8_Scroll;
+                Superlistbox control = _Superlistbox8;
+                if (control != null)
+                {
+                    control.Scroll -= value2;
+                }
+                _Superlistbox8 = value;
+                control = _Superlistbox8;
+                if (control != null)
+                {
+                    control.Scroll += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.GroupBox GroupBox53
+        {
+            get { return _GroupBox53; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _GroupBox53 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.CheckBox CheckBox30
+        {
+            get { return _CheckBox30; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _CheckBox30 = value; }
+        }
+
+        internal virtual Superlistbox Superlistbox9
+        {
+            get { return _Superlistbox9; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.Windows.Forms.ScrollEventHandler value2 = Superlistbox9_Scroll;
+                Superlistbox control = _Superlistbox9;
+                if (control != null)
+                {
+                    control.Scroll -= value2;
+                }
+                _Superlistbox9 = value;
+                control = _Superlistbox9;
+                if (control != null)
+                {
+                    control.Scroll += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Label Label86
+        {
+            get { return _Label86; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Label86 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Label Label89
+        {
+            get { return _Label89; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Label89 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.CheckBox CheckBox31
+        {
+            get { return _CheckBox31; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _CheckBox31 = value; }
+        }
+
+        internal virtual Superlistbox Superlistbox10
+        {
+            get { return _Superlistbox10; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.Windows.Forms.ScrollEventHandler value2 = Superlistbox10_Scroll;
+                Superlistbox control = _Superlistbox10;
+                if (control != null)
+                {
+                    control.Scroll -= value2;
+                }
+                _Superlistbox10 = value;
+                control = _Superlistbox10;
+                if (control != null)
+                {
+                    control.Scroll += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Label Label90
+        {
+            get { return _Label90; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Label90 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Label Label92
+        {
+            get { return _Label92; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Label92 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.GroupBox GroupBox5
+        {
+            get { return _GroupBox5; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _GroupBox5 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button34
+        {
+            get { return _Button34; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button34_Click;
+                global::System.Windows.Forms.Button control = _Button34;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button34 = value;
+                control = _Button34;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button98
+        {
+            get { return _Button98; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button98_Click;
+                global::System.Windows.Forms.Button control = _Button98;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button98 = value;
+                control = _Button98;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button99
+        {
+            get { return _Button99; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button99_Click;
+                global::System.Windows.Forms.Button control = _Button99;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button99 = value;
+                control = _Button99;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button101
+        {
+            get { return _Button101; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button101_Click;
+                global::System.Windows.Forms.Button control = _Button101;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button101 = value;
+                control = _Button101;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button102
+        {
+            get { return _Button102; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button102_Click;
+                global::System.Windows.Forms.Button control = _Button102;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button102 = value;
+                control = _Button102;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button103
+        {
+            get { return _Button103; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button103_Click;
+                global::System.Windows.Forms.Button control = _Button103;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button103 = value;
+                control = _Button103;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button92
+        {
+            get { return _Button92; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button92_Click;
+                global::System.Windows.Forms.Button control = _Button92;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button92 = value;
+                control = _Button92;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button100
+        {
+            get { return _Button100; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button100_Click;
+                global::System.Windows.Forms.Button control = _Button100;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button100 = value;
+                control = _Button100;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Label Label29
+        {
+            get { return _Label29; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Label29 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.GroupBox GroupBox6
+        {
+            get { return _GroupBox6; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _GroupBox6 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button31
+        {
+            get { return _Button31; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button31_Click;
+                global::System.Windows.Forms.Button control = _Button31;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button31 = value;
+                control = _Button31;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button32
+        {
+            get { return _Button32; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button32_Click;
+                global::System.Windows.Forms.Button control = _Button32;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button32 = value;
+                control = _Button32;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button35
+        {
+            get { return _Button35; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button35_Click;
+                global::System.Windows.Forms.Button control = _Button35;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button35 = value;
+                control = _Button35;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.PictureBox PictureBox6
+        {
+            get { return _PictureBox6; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _PictureBox6 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.ListBox ListBox1
+        {
+            get { return _ListBox1; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = ListBox1_SelectedIndexChanged;
+                global::System.Windows.Forms.ListBox control = _ListBox1;
+                if (control != null)
+                {
+                    control.SelectedIndexChanged -= value2;
+                }
+                _ListBox1 = value;
+                control = _ListBox1;
+                if (control != null)
+                {
+                    control.SelectedIndexChanged += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.GroupBox GroupBox7
+        {
+            get { return _GroupBox7; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _GroupBox7 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.CheckBox CheckBox4
+        {
+            get { return _CheckBox4; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = CheckBox4_CheckedChanged;
+                global::System.Windows.Forms.CheckBox control = _CheckBox4;
+                if (control != null)
+                {
+                    control.CheckedChanged -= value2;
+                }
+                _CheckBox4 = value;
+                control = _CheckBox4;
+                if (control != null)
+                {
+                    control.CheckedChanged += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.CheckBox CheckBox6
+        {
+            get { return _CheckBox6; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = CheckBox6_CheckedChanged;
+                global::System.Windows.Forms.CheckBox control = _CheckBox6;
+                if (control != null)
+                {
+                    control.CheckedChanged -= value2;
+                }
+                _CheckBox6 = value;
+                control = _CheckBox6;
+                if (control != null)
+                {
+                    control.CheckedChanged += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.CheckBox CheckBox5
+        {
+            get { return _CheckBox5; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = CheckBox5_CheckedChanged;
+                global::System.Windows.Forms.CheckBox control = _CheckBox5;
+                if (control != null)
+                {
+                    control.CheckedChanged -= value2;
+                }
+                _CheckBox5 = value;
+                control = _CheckBox5;
+                if (control != null)
+                {
+                    control.CheckedChanged += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.CheckBox CheckBox7
+        {
+            get { return _CheckBox7; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = CheckBox7_CheckedChanged;
+                global::System.Windows.Forms.CheckBox control = _CheckBox7;
+                if (control != null)
+                {
+                    control.CheckedChanged -= value2;
+                }
+                _CheckBox7 = value;
+                control = _CheckBox7;
+                if (control != null)
+                {
+                    control.CheckedChanged += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Label Label18
+        {
+            get { return _Label18; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Label18 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Label Label20
+        {
+            get { return _Label20; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Label20 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Label Label22
+        {
+            get { return _Label22; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Label22 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Label Label24
+        {
+            get { return _Label24; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Label24 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button28
+        {
+            get { return _Button28; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button28_Click;
+                global::System.Windows.Forms.Button control = _Button28;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button28 = value;
+                control = _Button28;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.GroupBox GroupBox24
+        {
+            get { return _GroupBox24; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _GroupBox24 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button13
+        {
+            get { return _Button13; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button13_Click;
+                global::System.Windows.Forms.Button control = _Button13;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button13 = value;
+                control = _Button13;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button14
+        {
+            get { return _Button14; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button14_Click;
+                global::System.Windows.Forms.Button control = _Button14;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button14 = value;
+                control = _Button14;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button15
+        {
+            get { return _Button15; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button15_Click;
+                global::System.Windows.Forms.Button control = _Button15;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button15 = value;
+                control = _Button15;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button16
+        {
+            get { return _Button16; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button16_Click;
+                global::System.Windows.Forms.Button control = _Button16;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button16 = value;
+                control = _Button16;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button22
+        {
+            get { return _Button22; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button22_Click;
+                global::System.Windows.Forms.Button control = _Button22;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button22 = value;
+                control = _Button22;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button80
+        {
+            get { return _Button80; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button80_Click;
+                global::System.Windows.Forms.Button control = _Button80;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button80 = value;
+                control = _Button80;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button81
+        {
+            get { return _Button81; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button81_Click;
+                global::System.Windows.Forms.Button control = _Button81;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button81 = value;
+                control = _Button81;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button87
+        {
+            get { return _Button87; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button87_Click;
+                global::System.Windows.Forms.Button control = _Button87;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button87 = value;
+                control = _Button87;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.PictureBox PictureBox2
+        {
+            get { return _PictureBox2; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _PictureBox2 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.PictureBox PictureBox5
+        {
+            get { return _PictureBox5; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _PictureBox5 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.PictureBox PictureBox14
+        {
+            get { return _PictureBox14; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _PictureBox14 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.PictureBox PictureBox15
+        {
+            get { return _PictureBox15; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _PictureBox15 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.GroupBox GroupBox23
+        {
+            get { return _GroupBox23; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _GroupBox23 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button17
+        {
+            get { return _Button17; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button17 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button18
+        {
+            get { return _Button18; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button18 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button39
+        {
+            get { return _Button39; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button39 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button40
+        {
+            get { return _Button40; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button40 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button45
+        {
+            get { return _Button45; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button45 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button46
+        {
+            get { return _Button46; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button46 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button47
+        {
+            get { return _Button47; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button47 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button49
+        {
+            get { return _Button49; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button49 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button50
+        {
+            get { return _Button50; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button50 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button51
+        {
+            get { return _Button51; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button51 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button52
+        {
+            get { return _Button52; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button52 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button53
+        {
+            get { return _Button53; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button53 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button57
+        {
+            get { return _Button57; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button57 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button61
+        {
+            get { return _Button61; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button61 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button62
+        {
+            get { return _Button62; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button62 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button63
+        {
+            get { return _Button63; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button63 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button64
+        {
+            get { return _Button64; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button64 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button65
+        {
+            get { return _Button65; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button65 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button66
+        {
+            get { return _Button66; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button66 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button67
+        {
+            get { return _Button67; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button67 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button68
+        {
+            get { return _Button68; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button68 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button69
+        {
+            get { return _Button69; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button69 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button70
+        {
+            get { return _Button70; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button70 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button71
+        {
+            get { return _Button71; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button71 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button72
+        {
+            get { return _Button72; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button72 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button73
+        {
+            get { return _Button73; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button73 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button74
+        {
+            get { return _Button74; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button74 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button75
+        {
+            get { return _Button75; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button75 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button76
+        {
+            get { return _Button76; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Button76 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button85
+        {
+            get { return _Button85; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button85_ContextMenuStripChanged;
+                global::System.Windows.Forms.Button control = _Button85;
+                if (control != null)
+                {
+                    control.ContextMenuStripChanged -= value2;
+                }
+                _Button85 = value;
+                control = _Button85;
+                if (control != null)
+                {
+                    control.ContextMenuStripChanged += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.GroupBox GroupBox29
+        {
+            get { return _GroupBox29; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _GroupBox29 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.RadioButton RBCustom
+        {
+            get { return _RBCustom; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _RBCustom = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.TextBox TextBox78
+        {
+            get { return _TextBox78; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _TextBox78 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button83
+        {
+            get { return _Button83; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button83_Click_1;
+                global::System.Windows.Forms.Button control = _Button83;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button83 = value;
+                control = _Button83;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.GroupBox GroupBox12
+        {
+            get { return _GroupBox12; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _GroupBox12 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.TextBox TextBox77
+        {
+            get { return _TextBox77; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _TextBox77 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button91
+        {
+            get { return _Button91; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button91_Click;
+                global::System.Windows.Forms.Button control = _Button91;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button91 = value;
+                control = _Button91;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.GroupBox GroupBox13
+        {
+            get { return _GroupBox13; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _GroupBox13 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button21
+        {
+            get { return _Button21; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button21_Click;
+                global::System.Windows.Forms.Button control = _Button21;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button21 = value;
+                control = _Button21;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button90
+        {
+            get { return _Button90; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button90_Click;
+                global::System.Windows.Forms.Button control = _Button90;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button90 = value;
+                control = _Button90;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button97
+        {
+            get { return _Button97; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button97_Click;
+                global::System.Windows.Forms.Button control = _Button97;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button97 = value;
+                control = _Button97;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button88
+        {
+            get { return _Button88; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button88_Click;
+                global::System.Windows.Forms.Button control = _Button88;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button88 = value;
+                control = _Button88;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button89
+        {
+            get { return _Button89; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button89_Click;
+                global::System.Windows.Forms.Button control = _Button89;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button89 = value;
+                control = _Button89;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button95
+        {
+            get { return _Button95; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button95_Click;
+                global::System.Windows.Forms.Button control = _Button95;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button95 = value;
+                control = _Button95;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button96
+        {
+            get { return _Button96; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button96_Click;
+                global::System.Windows.Forms.Button control = _Button96;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button96 = value;
+                control = _Button96;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.GroupBox GroupBox25
+        {
+            get { return _GroupBox25; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _GroupBox25 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.TextBox TextBox1
+        {
+            get { return _TextBox1; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _TextBox1 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button33
+        {
+            get { return _Button33; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button33_Click;
+                global::System.Windows.Forms.Button control = _Button33;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button33 = value;
+                control = _Button33;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.TextBox TextBox28
+        {
+            get { return _TextBox28; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _TextBox28 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button30
+        {
+            get { return _Button30; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button30_Click;
+                global::System.Windows.Forms.Button control = _Button30;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button30 = value;
+                control = _Button30;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.TextBox TextBox26
+        {
+            get { return _TextBox26; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _TextBox26 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button27
+        {
+            get { return _Button27; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button27_Click;
+                global::System.Windows.Forms.Button control = _Button27;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button27 = value;
+                control = _Button27;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.TextBox TextBox21
+        {
+            get { return _TextBox21; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _TextBox21 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.TextBox TextBox16
+        {
+            get { return _TextBox16; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _TextBox16 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.TextBox TextBox15
+        {
+            get { return _TextBox15; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _TextBox15 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.TextBox TextBox59
+        {
+            get { return _TextBox59; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _TextBox59 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.TextBox TextBox14
+        {
+            get { return _TextBox14; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _TextBox14 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button12
+        {
+            get { return _Button12; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button12_Click;
+                global::System.Windows.Forms.Button control = _Button12;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button12 = value;
+                control = _Button12;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.TextBox TextBox22
+        {
+            get { return _TextBox22; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _TextBox22 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button26
+        {
+            get { return _Button26; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button26_Click;
+                global::System.Windows.Forms.Button control = _Button26;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button26 = value;
+                control = _Button26;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.CheckBox CheckBox8
+        {
+            get { return _CheckBox8; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = CheckBox8_CheckedChanged;
+                global::System.Windows.Forms.CheckBox control = _CheckBox8;
+                if (control != null)
+                {
+                    control.CheckedChanged -= value2;
+                }
+                _CheckBox8 = value;
+                control = _CheckBox8;
+                if (control != null)
+                {
+                    control.CheckedChanged += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.TextBox TextBox29
+        {
+            get { return _TextBox29; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _TextBox29 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button105
+        {
+            get { return _Button105; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button105_Click;
+                global::System.Windows.Forms.Button control = _Button105;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button105 = value;
+                control = _Button105;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button106
+        {
+            get { return _Button106; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button106_Click;
+                global::System.Windows.Forms.Button control = _Button106;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button106 = value;
+                control = _Button106;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button108
+        {
+            get { return _Button108; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button108_Click;
+                global::System.Windows.Forms.Button control = _Button108;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button108 = value;
+                control = _Button108;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.RichTextBox RichTextBox1
+        {
+            get { return _RichTextBox1; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = RichTextBox1_TextChanged;
+                global::System.Windows.Forms.RichTextBox control = _RichTextBox1;
+                if (control != null)
+                {
+                    control.TextChanged -= value2;
+                }
+                _RichTextBox1 = value;
+                control = _RichTextBox1;
+                if (control != null)
+                {
+                    control.TextChanged += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.TabPage TabPage1
+        {
+            get { return _TabPage1; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = TabPage1_Click;
+                global::System.Windows.Forms.TabPage control = _TabPage1;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _TabPage1 = value;
+                control = _TabPage1;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.TabPage TabPage2
+        {
+            get { return _TabPage2; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _TabPage2 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.TabPage TabPage3
+        {
+            get { return _TabPage3; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _TabPage3 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.TabPage TabPage4
+        {
+            get { return _TabPage4; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = TabPage4_Click;
+                global::System.Windows.Forms.TabPage control = _TabPage4;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _TabPage4 = value;
+                control = _TabPage4;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.TabPage TabPage5
+        {
+            get { return _TabPage5; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _TabPage5 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.TabPage TabPage6
+        {
+            get { return _TabPage6; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _TabPage6 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.StatusStrip StatusStrip1
+        {
+            get { return _StatusStrip1; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _StatusStrip1 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.ToolStripStatusLabel Tslabel1
+        {
+            get { return _Tslabel1; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _Tslabel1 = value; }
+        }
+
+        internal virtual global::System.IO.Ports.SerialPort SerialPort1
+        {
+            get { return _SerialPort1; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set { _SerialPort1 = value; }
+        }
+
+        internal virtual global::System.Windows.Forms.Timer Timer1
+        {
+            get { return _Timer1; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Timer1_Tick;
+                global::System.Windows.Forms.Timer control = _Timer1;
+                if (control != null)
+                {
+                    control.Tick -= value2;
+                }
+                _Timer1 = value;
+                control = _Timer1;
+                if (control != null)
+                {
+                    control.Tick += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Timer Timer2
+        {
+            get { return _Timer2; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Timer2_Tick;
+                global::System.Windows.Forms.Timer control = _Timer2;
+                if (control != null)
+                {
+                    control.Tick -= value2;
+                }
+                _Timer2 = value;
+                control = _Timer2;
+                if (control != null)
+                {
+                    control.Tick += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Timer Timer3
+        {
+            get { return _Timer3; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Timer3_Tick;
+                global::System.Windows.Forms.Timer control = _Timer3;
+                if (control != null)
+                {
+                    control.Tick -= value2;
+                }
+                _Timer3 = value;
+                control = _Timer3;
+                if (control != null)
+                {
+                    control.Tick += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Timer Timer4
+        {
+            get { return _Timer4; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Timer4_Tick;
+                global::System.Windows.Forms.Timer control = _Timer4;
+                if (control != null)
+                {
+                    control.Tick -= value2;
+                }
+                _Timer4 = value;
+                control = _Timer4;
+                if (control != null)
+                {
+                    control.Tick += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Timer Timer5
+        {
+            get { return _Timer5; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Timer5_Tick;
+                global::System.Windows.Forms.Timer control = _Timer5;
+                if (control != null)
+                {
+                    control.Tick -= value2;
+                }
+                _Timer5 = value;
+                control = _Timer5;
+                if (control != null)
+                {
+                    control.Tick += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Timer Timer6
+        {
+            get { return _Timer6; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Timer6_Tick;
+                global::System.Windows.Forms.Timer control = _Timer6;
+                if (control != null)
+                {
+                    control.Tick -= value2;
+                }
+                _Timer6 = value;
+                control = _Timer6;
+                if (control != null)
+                {
+                    control.Tick += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Timer AliveTimer
+        {
+            get { return _AliveTimer; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = AliveTimer_Tick;
+                global::System.Windows.Forms.Timer control = _AliveTimer;
+                if (control != null)
+                {
+                    control.Tick -= value2;
+                }
+                _AliveTimer = value;
+                control = _AliveTimer;
+                if (control != null)
+                {
+                    control.Tick += value2;
+                }
+            }
+        }
+
+        internal virtual Superlistbox Superlistbox1
+        {
+            get { return _Superlistbox1; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Superlistbox1_SelectedIndexChanged;
+                Superlistbox control = _Superlistbox1;
+                if (control != null)
+                {
+                    control.SelectedIndexChanged -= value2;
+                }
+                _Superlistbox1 = value;
+                control = _Superlistbox1;
+                if (control != null)
+                {
+                    control.SelectedIndexChanged += value2;
+                }
+            }
+        }
+
+        internal virtual Superlistbox Superlistbox6
+        {
+            get { return _Superlistbox6; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.Windows.Forms.ScrollEventHandler value2 = Superlistbox6_Scroll;
+                global::System.EventHandler value3 = Superlistbox6_SelectedIndexChanged;
+                Superlistbox control = _Superlistbox6;
+                if (control != null)
+                {
+                    control.Scroll -= value2;
+                    control.SelectedIndexChanged -= value3;
+                }
+                _Superlistbox6 = value;
+                control = _Superlistbox6;
+                if (control != null)
+                {
+                    control.Scroll += value2;
+                    control.SelectedIndexChanged += value3;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.GroupBox GroupBox50
+        {
+            get { return _GroupBox50; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = GroupBox50_Enter;
+                global::System.Windows.Forms.GroupBox control = _GroupBox50;
+                if (control != null)
+                {
+                    control.Enter -= value2;
+                }
+                _GroupBox50 = value;
+                control = _GroupBox50;
+                if (control != null)
+                {
+                    control.Enter += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.PictureBox PictureBox1
+        {
+            get { return _PictureBox1; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = PictureBox1_Click;
+                global::System.Windows.Forms.PictureBox control = _PictureBox1;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _PictureBox1 = value;
+                control = _PictureBox1;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button82
+        {
+            get { return _Button82; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button82_Click;
+                global::System.Windows.Forms.Button control = _Button82;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button82 = value;
+                control = _Button82;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
+
+        internal virtual global::System.Windows.Forms.Button Button94
+        {
+            get { return _Button94; }
+            [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            set
+            {
+                global::System.EventHandler value2 = Button94_Click;
+                global::System.Windows.Forms.Button control = _Button94;
+                if (control != null)
+                {
+                    control.Click -= value2;
+                }
+                _Button94 = value;
+                control = _Button94;
+                if (control != null)
+                {
+                    control.Click += value2;
+                }
+            }
+        }
         #endregion
     }
 }

@@ -1,0 +1,45 @@
+// PLACEHOLDERS until the Actuators routines are written: delete this file then.
+namespace TalneDex { public partial class Form1 {
+private void Fan1On_CheckedChanged(object sender, System.EventArgs e) {}
+private void Fan1Off_CheckedChanged(object sender, System.EventArgs e) {}
+private void FAN2ON_CheckedChanged(object sender, System.EventArgs e) {}
+private void FAN2Off_CheckedChanged(object sender, System.EventArgs e) {}
+private void PumpOn_CheckedChanged(object sender, System.EventArgs e) {}
+private void PumpOff_CheckedChanged(object sender, System.EventArgs e) {}
+private void VInjOn_CheckedChanged(object sender, System.EventArgs e) {}
+private void VInjOff_CheckedChanged(object sender, System.EventArgs e) {}
+private void HInjON_CheckedChanged(object sender, System.EventArgs e) {}
+private void HInjOff_CheckedChanged(object sender, System.EventArgs e) {}
+private void VBobON_CheckedChanged(object sender, System.EventArgs e) {}
+private void VBobOff_CheckedChanged(object sender, System.EventArgs e) {}
+private void HBobOn_CheckedChanged(object sender, System.EventArgs e) {}
+private void HBobOff_CheckedChanged(object sender, System.EventArgs e) {}
+private void LampOn_CheckedChanged(object sender, System.EventArgs e) {}
+private void LampOff_CheckedChanged(object sender, System.EventArgs e) {}
+private void TempOn_CheckedChanged(object sender, System.EventArgs e) {}
+private void TempOff_CheckedChanged(object sender, System.EventArgs e) {}
+private void OilOn_CheckedChanged(object sender, System.EventArgs e) {}
+private void OilOff_CheckedChanged(object sender, System.EventArgs e) {}
+private void CanisterOn_CheckedChanged(object sender, System.EventArgs e) {}
+private void CanisterOff_CheckedChanged(object sender, System.EventArgs e) {}
+private void StepperOn_CheckedChanged(object sender, System.EventArgs e) {}
+private void RadioButton7_CheckedChanged(object sender, System.EventArgs e) {}
+private void RpmOn_CheckedChanged(object sender, System.EventArgs e) {}
+private void RpmOff_CheckedChanged(object sender, System.EventArgs e) {}
+private void SpeedON_CheckedChanged(object sender, System.EventArgs e) {}
+private void SpeedOff_CheckedChanged(object sender, System.EventArgs e) {}
+private void Button19_Click_1(object sender, System.EventArgs e) {}
+private void Button20_Click_1(object sender, System.EventArgs e) {}
+private void Button23_Click_1(object sender, System.EventArgs e) {}
+private void Button24_Click_1(object sender, System.EventArgs e) {}
+private void Button25_Click_1(object sender, System.EventArgs e) {}
+private void Button36_Click_1(object sender, System.EventArgs e) {}
+private void Button77_Click_1(object sender, System.EventArgs e) {}
+private void TextBox30_TextChanged(object sender, System.EventArgs e) {}
+private void TextBox45_TextChanged(object sender, System.EventArgs e) {}
+private void TextBox46_TextChanged(object sender, System.EventArgs e) {}
+private void TextBox47_TextChanged(object sender, System.EventArgs e) {}
+private void TextBox57_TextChanged(object sender, System.EventArgs e) {}
+private void TextBox58_TextChanged(object sender, System.EventArgs e) {}
+private void GroupBox33_Enter(object sender, System.EventArgs e) {}
+}}

@@ -29,5 +29,156 @@ namespace TalneDex
             }
             return ok;
         }
+
+        /// <summary>
+        /// Starts routine `data` (its local id, then any argument bytes) with service 31 on the
+        /// module tx/rx, the length byte counted from it, and shows whether the module answered
+        /// positively (71). With session, DiagMode opens the session first and StopBBS ends it
+        /// before the outcome is shown; without, the caller wraps it (E7smInitsession and
+        /// E7smEndsession, EasyDown1 and EasyDown2).
+        /// </summary>
+        private void StartRoutine(string tx, string rx, string data, bool session, string what)
+        {
+            if (SerialPort1.IsOpen)
+            {
+                PaniBBSMode(tx, rx);
+                if (session)
+                {
+                    DiagMode();
+                }
+                bool ok = IsPositive(SendElm((data.Length / 2 + 1).ToString("X2") + "31" + data, 99, 2f), "71");
+                if (session)
+                {
+                    StopBBS();
+                }
+                ShowOutcome(ok, what);
+            }
+        }
+
+        /// <summary>
+        /// Service reset on the dash (7E3/7EB) for models 1 (flag false) and 5 (flag true): start
+        /// routine 04 with the flag as its argument byte, 01 or 00 ("03 31 04 01"). Routine 04 is
+        /// the service reset code Button13 passes to EasyReset and E7sm; using it on the dash is
+        /// this program's choice.
+        /// </summary>
+        private void ServiceDASHReset(bool flag)
+        {
+            StartRoutine("7E3", "7EB", "04" + (flag ? "01" : "00"), true, "Service reset");
+        }
+
+        /// <summary>
+        /// Service reset on the dash (7E3/7EB) for model 8 and Button80: start routine 04 without
+        /// an argument byte ("02 31 04"); the request is this program's choice, as in
+        /// ServiceDASHReset.
+        /// </summary>
+        private void ServiceDASHReset2()
+        {
+            StartRoutine("7E3", "7EB", "04", true, "Service reset");
+        }
+
+        /// <summary>
+        /// Desmo service reset on the dash (7E3/7EB): start routine 05, the code Button14 passes to
+        /// EasyReset and E7sm, with the flag as its argument byte, 01 or 00 ("03 31 05 01"). Models
+        /// 5, 6 and 7 pass true and model 1 false; model 8 passes none, and the default, false, is
+        /// this program's choice.
+        /// </summary>
+        private void DesmoDASHReset(bool flag = false)
+        {
+            StartRoutine("7E3", "7EB", "05" + (flag ? "01" : "00"), true, "Desmo reset");
+        }
+
+        /// <summary>
+        /// The open step before EasyReset: opens the diagnostic session of the model 2 module on
+        /// 500/510 with DiagMode, as E7smInitsession opens model 3's.
+        /// </summary>
+        private void EasyDown1()
+        {
+            if (SerialPort1.IsOpen)
+            {
+                PaniBBSMode("500", "510");
+                DiagMode();
+            }
+        }
+
+        /// <summary>
+        /// Starts routine `code` on the model 2 module (500/510), "02 31 code", within the session
+        /// that EasyDown1 opens and EasyDown2 ends: 04 service, 05 desmo, 07 PIN, 08 keys.
+        /// </summary>
+        private void EasyReset(string code)
+        {
+            StartRoutine("500", "510", code, false, "Reset " + code);
+        }
+
+        /// <summary>
+        /// The close step after EasyReset: ends the model 2 module's session with stop (20), as
+        /// StopBBS does, but leaves Tslabel1 showing EasyReset's outcome.
+        /// </summary>
+        private void EasyDown2()
+        {
+            if (SerialPort1.IsOpen)
+            {
+                PaniBBSMode("500", "510");
+                SendElm("0120", 22, 1f);
+            }
+        }
+
+        /// <summary>
+        /// Starts routine `code` on the model 3 module (7E2/7EA), "02 31 code", within the session
+        /// that E7smInitsession opens and E7smEndsession ends: 04 service (Button13), 05 desmo
+        /// (Button14), 07 PIN (Button22), 08 keys (Button81).
+        /// </summary>
+        private void E7sm(string code)
+        {
+            StartRoutine("7E2", "7EA", code, false, "Reset " + code);
+        }
+
+        /// <summary>
+        /// Starts routine `code` on the M3C module of models 4 and 5 (500/510), "02 31 code", in a
+        /// session of its own; Button22 passes 23, the PIN reset.
+        /// </summary>
+        private void M3cReset(string code)
+        {
+            StartRoutine("500", "510", code, true, "M3C reset " + code);
+        }
+
+        /// <summary>
+        /// PIN reset of model 5, whose M3C module is model 4's: routine 23, as Button22 passes to
+        /// M3cReset for model 4.
+        /// </summary>
+        private void ScramblerPin()
+        {
+            M3cReset("23");
+        }
+
+        /// <summary>
+        /// PIN reset of model 2: routine 07 (the PIN code Button22 passes to E7sm) between the
+        /// Easy open and close steps.
+        /// </summary>
+        private void easyPin()
+        {
+            EasyDown1();
+            EasyReset("07");
+            EasyDown2();
+        }
+
+        /// <summary>
+        /// Key reset of model 5 on its M3C module: routine 08, the key code Button81 passes to
+        /// E7sm; the code names none for the M3C, so 08 is this program's choice.
+        /// </summary>
+        private void Scramblerkeyreset()
+        {
+            M3cReset("08");
+        }
+
+        /// <summary>
+        /// Key reset of model 2: routine 08 (the key code Button81 passes to E7sm) between the
+        /// Easy open and close steps.
+        /// </summary>
+        private void Easykeyreset()
+        {
+            EasyDown1();
+            EasyReset("08");
+            EasyDown2();
+        }
     }
 }

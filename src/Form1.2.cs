@@ -800,14 +800,14 @@ namespace TalneDex
                     Thread.Sleep(100);
                     text = SendElm("031001" + pid, 12, 1f);
                     Thread.Sleep(250);
-                    SerialPort1.ReadExisting();
+                    ReadWaiting();
                     Thread.Sleep(250);
                 }
             }
 
             // Runs on every path, so any leftover input is cleared before the caller's next
             // request.
-            SerialPort1.ReadExisting();
+            ReadWaiting();
             Thread.Sleep(300);
         }
 

@@ -53,13 +53,22 @@ namespace TalneDex
             }
             SerialPort1.Write(cmd + "\r");
             DateTime end = DateTime.Now.AddSeconds(timeout);
-            string text = SerialPort1.ReadExisting();
+            string text = ReadWaiting();
             while (text.Length < len && !text.EndsWith(">") && DateTime.Now < end)
             {
                 Thread.Sleep(10);
-                text += SerialPort1.ReadExisting();
+                text += ReadWaiting();
             }
             return text;
+        }
+
+        /// <summary>
+        /// What the adapter has sent that is not read yet, "" when nothing is waiting, as
+        /// ReadExisting gives it on Windows: Mono's ReadExisting waits for a byte when none is there.
+        /// </summary>
+        private string ReadWaiting()
+        {
+            return SerialPort1.BytesToRead > 0 ? SerialPort1.ReadExisting() : "";
         }
 
         /// <summary>
@@ -154,7 +163,7 @@ namespace TalneDex
             while (frame == "" && DateTime.Now < end)
             {
                 Thread.Sleep(10);
-                text += SerialPort1.ReadExisting();
+                text += ReadWaiting();
                 frame = MonitoredFrame(text, id, len);
             }
             // Any character stops the monitor; the adapter then answers STOPPED and its prompt.

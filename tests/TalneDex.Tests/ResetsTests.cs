@@ -58,6 +58,9 @@ namespace TalneDex.Tests
         // Button81, answered OK: Scramblerkeyreset (model 5), Easykeyreset (model 2).
         [InlineData("Button81_Click", 5, null, "500 021081, 500 023108, 500 0120", "M3C reset 08: success", true)]
         [InlineData("Button81_Click", 2, null, "500 021081, 500 023108, 500 0120", "Reset 08: success", true)]
+        // Button15 (model 7) and Button16 (model 2): their raw frames on the header in force.
+        [InlineData("Button15_Click", 7, null, "7DF 6C00402000000000 x5", "Frame 6c00402000000000 sent 5 times", false)]
+        [InlineData("Button16_Click", 2, null, "7DF 6C40002000000000 x5", "Frame 6c40002000000000 sent 5 times", false)]
         [InlineData("Button87_Click", 0, null, "500 0000002040000000 x30", "Frame 0000002040000000 sent 30 times", false)]
         public void EachBranchSendsItsRequestsAndShowsTheOutcome(string button, int bike, string model, string requests, string said, bool ok)
         {

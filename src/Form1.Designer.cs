@@ -1296,6 +1296,8 @@ namespace TalneDex
             Timer5 = new global::System.Windows.Forms.Timer(components);
             Timer6 = new global::System.Windows.Forms.Timer(components);
             AliveTimer = new global::System.Windows.Forms.Timer(components);
+            // Superlistbox1, Superlistbox6, GroupBox50, PictureBox1, Button82 and Button94 are bound
+            // by the code but hold nothing it uses: made so that their handlers are wired, not shown.
             Superlistbox1 = new Superlistbox();
             Superlistbox6 = new Superlistbox();
             GroupBox50 = new global::System.Windows.Forms.GroupBox();

@@ -20,15 +20,27 @@ namespace TalneDex
         /// </summary>
         private void StartControl(string id, string state)
         {
-            if (SerialPort1.IsOpen)
-            {
-                PaniBBSMode(GlobalVariables.pid, GlobalVariables.pid == "500" ? "510" : "7EA");
-                string request = (3 + state.Length / 2).ToString("X2") + "30" + id + "07" + state;
-                ShowOutcome(IsPositive(SendElm(request, 99, 1f), "70"), "I/O control " + id);
-            }
+            Request(GlobalVariables.pid, PidRx(), "30", id + "07" + state, false, false, "I/O control " + id);
+            KeepControl(id);
+        }
+
+        /// <summary>
+        /// Records the local id under control in Cmd1 and starts AliveTimer, which keeps the
+        /// session alive and hands control back on its fifth tick.
+        /// </summary>
+        private void KeepControl(string id)
+        {
             GlobalVariables.Cmd1 = id;
             GlobalVariables.Alivecount = 0;
             AliveTimer.Enabled = true;
+        }
+
+        /// <summary>
+        /// The reply id of the module GlobalVariables.pid names: 510 for 500, else 7EA.
+        /// </summary>
+        private static string PidRx()
+        {
+            return GlobalVariables.pid == "500" ? "510" : "7EA";
         }
 
         /// <summary>
@@ -38,24 +50,18 @@ namespace TalneDex
         private void HandBack(string id)
         {
             AliveTimer.Enabled = false;
-            if (SerialPort1.IsOpen)
-            {
-                PaniBBSMode(GlobalVariables.pid, GlobalVariables.pid == "500" ? "510" : "7EA");
-                ShowOutcome(IsPositive(SendElm("0330" + id + "00", 99, 1f), "70"), "Control of " + id + " handed back");
-            }
+            Request(GlobalVariables.pid, PidRx(), "30", id + "00", false, false, "Control of " + id + " handed back");
         }
 
         /// <summary>
-        /// Runs the fan through Fan() and keeps it under control as StartControl does.
+        /// Runs the fan through Fan() and keeps it under control with KeepControl.
         /// </summary>
         private void Fan1On_CheckedChanged(object sender, EventArgs e)
         {
             if (Fan1On.Checked)
             {
                 Fan();
-                GlobalVariables.Cmd1 = Fan1Id;
-                GlobalVariables.Alivecount = 0;
-                AliveTimer.Enabled = true;
+                KeepControl(Fan1Id);
             }
         }
 

@@ -129,6 +129,40 @@ namespace TalneDex
         }
 
         /// <summary>
+        /// Sends `service` with `data` to the module tx/rx, with DiagMode first when openSession
+        /// and StopBBS after when endSession, and shows the outcome. Returns whether the reply
+        /// starts with the positive byte, service + 0x40; false when the port is closed.
+        /// </summary>
+        private bool Request(string tx, string rx, string service, string data, bool openSession, bool endSession, string what)
+        {
+            bool ok = false;
+            if (SerialPort1.IsOpen)
+            {
+                PaniBBSMode(tx, rx);
+                if (openSession)
+                {
+                    DiagMode();
+                }
+                ok = IsPositive(SendElm(WithLength(service, data), 99, 2f), (Convert.ToInt32(service, 16) + 0x40).ToString("X2"));
+                if (endSession)
+                {
+                    StopBBS();
+                }
+                ShowOutcome(ok, what);
+            }
+            return ok;
+        }
+
+        /// <summary>
+        /// A request as the code types it: the length byte, counted from service and data, then
+        /// both, as in "0430020701".
+        /// </summary>
+        private static string WithLength(string service, string data)
+        {
+            return (data.Length / 2 + 1).ToString("X2") + service + data;
+        }
+
+        /// <summary>
         /// Shows a routine's outcome where the form shows outcomes: Tslabel1 says whether `what`
         /// was done, and on success Label28 shows OK in green, as Exvl shows it. Called after the
         /// session ends, since StopBBS clears Tslabel1.

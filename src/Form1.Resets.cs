@@ -12,47 +12,7 @@ namespace TalneDex
         /// </summary>
         private bool M3cTest(string cmd, bool openSession, bool endSession)
         {
-            bool ok = false;
-            if (SerialPort1.IsOpen)
-            {
-                PaniBBSMode("500", "510");
-                if (openSession)
-                {
-                    DiagMode();
-                }
-                ok = IsPositive(SendElm((cmd.Length / 2 + 1).ToString("X2") + "30" + cmd, 99, 2f), "70");
-                if (endSession)
-                {
-                    StopBBS();
-                }
-                ShowOutcome(ok, "I/O control " + cmd);
-            }
-            return ok;
-        }
-
-        /// <summary>
-        /// Starts routine `data` (its local id, then any argument bytes) with service 31 on the
-        /// module tx/rx, the length byte counted from it, and shows whether the module answered
-        /// positively (71). With session, DiagMode opens the session first and StopBBS ends it
-        /// before the outcome is shown; without, the caller wraps it (E7smInitsession and
-        /// E7smEndsession, EasyDown1 and EasyDown2).
-        /// </summary>
-        private void StartRoutine(string tx, string rx, string data, bool session, string what)
-        {
-            if (SerialPort1.IsOpen)
-            {
-                PaniBBSMode(tx, rx);
-                if (session)
-                {
-                    DiagMode();
-                }
-                bool ok = IsPositive(SendElm((data.Length / 2 + 1).ToString("X2") + "31" + data, 99, 2f), "71");
-                if (session)
-                {
-                    StopBBS();
-                }
-                ShowOutcome(ok, what);
-            }
+            return Request("500", "510", "30", cmd, openSession, endSession, "I/O control " + cmd);
         }
 
         /// <summary>
@@ -63,7 +23,7 @@ namespace TalneDex
         /// </summary>
         private void ServiceDASHReset(bool flag)
         {
-            StartRoutine("7E3", "7EB", "04" + (flag ? "01" : "00"), true, "Service reset");
+            Request("7E3", "7EB", "31", "04" + (flag ? "01" : "00"), true, true, "Service reset");
         }
 
         /// <summary>
@@ -73,7 +33,7 @@ namespace TalneDex
         /// </summary>
         private void ServiceDASHReset2()
         {
-            StartRoutine("7E3", "7EB", "04", true, "Service reset");
+            Request("7E3", "7EB", "31", "04", true, true, "Service reset");
         }
 
         /// <summary>
@@ -84,7 +44,7 @@ namespace TalneDex
         /// </summary>
         private void DesmoDASHReset(bool flag = false)
         {
-            StartRoutine("7E3", "7EB", "05" + (flag ? "01" : "00"), true, "Desmo reset");
+            Request("7E3", "7EB", "31", "05" + (flag ? "01" : "00"), true, true, "Desmo reset");
         }
 
         /// <summary>
@@ -106,7 +66,7 @@ namespace TalneDex
         /// </summary>
         private void EasyReset(string code)
         {
-            StartRoutine("500", "510", code, false, "Reset " + code);
+            Request("500", "510", "31", code, false, false, "Reset " + code);
         }
 
         /// <summary>
@@ -129,7 +89,7 @@ namespace TalneDex
         /// </summary>
         private void E7sm(string code)
         {
-            StartRoutine("7E2", "7EA", code, false, "Reset " + code);
+            Request("7E2", "7EA", "31", code, false, false, "Reset " + code);
         }
 
         /// <summary>
@@ -138,7 +98,7 @@ namespace TalneDex
         /// </summary>
         private void M3cReset(string code)
         {
-            StartRoutine("500", "510", code, true, "M3C reset " + code);
+            Request("500", "510", "31", code, true, true, "M3C reset " + code);
         }
 
         /// <summary>

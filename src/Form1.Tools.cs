@@ -25,7 +25,7 @@ namespace TalneDex
                 {
                     string seed = ReplyData(reply).Substring(4);
                     string key = string.Concat(seed.Select(c => (15 - Convert.ToInt32(c.ToString(), 16)).ToString("X")));
-                    ok = IsPositive(SendElm((key.Length / 2 + 2).ToString("X2") + "2702" + key, 99, 2f), "67");
+                    ok = IsPositive(SendElm(WithLength("27", "02" + key), 99, 2f), "67");
                 }
                 if (!ok)
                 {
@@ -60,14 +60,7 @@ namespace TalneDex
         /// </summary>
         private void datedujour()
         {
-            if (SerialPort1.IsOpen)
-            {
-                PaniBBSMode("7E3", "7EB");
-                DiagMode();
-                bool ok = IsPositive(SendElm("053B02" + DateTime.Today.ToString("ddMMyy"), 99, 2f), "7B");
-                StopBBS();
-                ShowOutcome(ok, "Date written to the dash");
-            }
+            Request("7E3", "7EB", "3B", "02" + DateTime.Today.ToString("ddMMyy"), true, true, "Date written to the dash");
         }
 
         /// <summary>
@@ -94,14 +87,7 @@ namespace TalneDex
         /// </summary>
         private void M4dCmd(string id, string data)
         {
-            if (SerialPort1.IsOpen)
-            {
-                PaniBBSMode("7E0", "7E8");
-                DiagMode();
-                bool ok = IsPositive(SendElm(((id + data).Length / 2 + 1).ToString("X2") + "30" + id + data, 99, 2f), "70");
-                StopBBS();
-                ShowOutcome(ok, "M4D I/O control " + id + " " + data);
-            }
+            Request("7E0", "7E8", "30", id + data, true, true, "M4D I/O control " + id + " " + data);
         }
     }
 }

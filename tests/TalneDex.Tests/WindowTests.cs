@@ -11,9 +11,8 @@ namespace TalneDex.Tests
         {
             using var bench = new Bench("console.json", connect: false);
             Form1 f = bench.Form;
-            Assert.Equal(new[] { "TabPage1", "TabPage2", "TabPage3", "TabPage4", "TabPage5", "TabPage6" },
-                f.TabControl1.TabPages.Cast<TabPage>().Select(p => p == f.TabPage1 ? "TabPage1" : p == f.TabPage2 ? "TabPage2"
-                    : p == f.TabPage3 ? "TabPage3" : p == f.TabPage4 ? "TabPage4" : p == f.TabPage5 ? "TabPage5" : p == f.TabPage6 ? "TabPage6" : "?"));
+            Assert.Equal(new[] { f.TabPage1, f.TabPage2, f.TabPage3, f.TabPage4, f.TabPage5, f.TabPage6 },
+                f.TabControl1.TabPages.Cast<TabPage>());
             Assert.False(f.TabPage3.Enabled);
             Assert.False(f.TabPage5.Enabled);
             Assert.False(f.GroupBox30.Enabled);

@@ -504,9 +504,9 @@ Module DTCManager
             AddLine("No response from " & ecu.Name)
             Exit Sub
         End If
-        ' TalkToECU returns a negative reply as text, so a reply beginning with "7F" is told apart
-        ' here from a DTC list.
-        If resp.ToUpper.StartsWith("7F") Then
+        ' TalkToECU returns a negative reply as text, behind its length byte (and CAN ID), so a
+        ' reply holding 7F and the read service is told apart here from a DTC list.
+        If resp.Replace(" ", "").ToUpper.Contains(If(ecu.IsUDS, "7F19", "7F18")) Then
             AddLine("Service not supported on " & ecu.Name)
             Exit Sub
         End If
@@ -521,7 +521,8 @@ Module DTCManager
             AddLine("Clear failed on " & ecu.Tx)
             Exit Sub
         End If
-        If resp.ToUpper.StartsWith("7F") Then
+        ' A denial holds 7F and the clear service behind its length byte (and CAN ID).
+        If resp.Replace(" ", "").ToUpper.Contains("7F14") Then
             AddLine("Clear denied on " & ecu.Tx)
             Exit Sub
         End If
@@ -644,11 +645,12 @@ Module DTCManager
     End Function
 
     ''' <summary>
-    ''' Each record is read as 6 hex digits: a 4-digit code, then a 2-digit status. For KWP the
-    ''' count byte follows "58" and the records start right after it, so in "5802012324..." the
-    ''' count is 2 and the first code is 0123 with status 24. For UDS the count comes from the
-    ''' length instead. Records start 8 digits past the end of "5902", so with the match at position
-    ''' 1 they start at 13, and 30 remaining digits give 5 records.
+    ''' A KWP record is 6 hex digits: a 4-digit code, then a 2-digit status. The count byte follows
+    ''' "58" and the records start right after it, so in "5802012324..." the count is 2 and the
+    ''' first code is 0123 with status 24. A UDS record is 8 digits: a 3-byte code, of which the
+    ''' first 4 digits are decoded, then the status. The count comes from the length instead, and
+    ''' records start after the availability mask byte that follows "5902", so with the match at
+    ''' position 1 they start at 7, and 32 remaining digits give 4 records.
     ''' </summary>
     Private Sub ParseDTCs(resp As String, ecu As EcuDef, filter As String)
         Dim pos As Integer = InStr(resp, filter, CompareMethod.Text)
@@ -660,9 +662,10 @@ Module DTCManager
 
         Dim numDtcs As Integer = 0
         Dim dataStart As Integer = 0
+        Dim recLen As Integer = If(ecu.IsUDS, 8, 6)
         If ecu.IsUDS Then
-            dataStart = pos + Len(filter) + 8
-            numDtcs = Len(Mid(resp, dataStart)) \ 6
+            dataStart = pos + Len(filter) + 2
+            numDtcs = Len(Mid(resp, dataStart)) \ recLen
         Else
             numDtcs = CInt(Val("&H" & Mid(resp, pos + 2, 2)))
             dataStart = pos + 4
@@ -670,7 +673,7 @@ Module DTCManager
 
         Dim dataLen As Integer = Len(Mid(resp, dataStart))
         ' A reply cut short yields fewer records than the ECU reported, and only those are read.
-        Dim actualDtcs As Integer = Math.Min(numDtcs, dataLen \ 6)
+        Dim actualDtcs As Integer = Math.Min(numDtcs, dataLen \ recLen)
 
         AddLine("──  (" & ecu.Tx & ") ──")
 
@@ -689,12 +692,12 @@ Module DTCManager
         AddLine("Reported: " & numDtcs & " | Readable: " & actualDtcs & " fault(s)")
 
         For i As Integer = 0 To actualDtcs - 1
-            Dim code As String = Mid(resp, dataStart + (6 * i), 4)
+            Dim code As String = Mid(resp, dataStart + (recLen * i), 4)
             ' A code of 0000 is skipped and not decoded.
             If code = "0000" Then Continue For
 
             Dim decoded As String = DecodeDtcCode(code)
-            Dim status As String = Mid(resp, dataStart + (6 * i) + 4, 2)
+            Dim status As String = Mid(resp, dataStart + (recLen * i) + recLen - 2, 2)
             ' Status 00 has no bit set, and such records are not printed.
             If status = "00" OrElse decoded = "??" OrElse String.IsNullOrEmpty(decoded) Then Continue For
 
@@ -991,7 +994,7 @@ Module DTCManager
         Dim udsTp As String = MainForm.SendElm("023E00", 800, 1.0F, False, False, False)
         Dim udsTpNorm As String = norm(udsTp)
         c("  Resp: " & udsTpNorm)
-        Dim udsTpWorks As Boolean = udsTpNorm.Contains("7E00") OrElse udsTpNorm.Contains("7E")
+        Dim udsTpWorks As Boolean = udsTpNorm.Contains("7E00")
 
         ' ====== ANALYSIS ======
         c(vbCrLf & "=== ANALYSIS ===")

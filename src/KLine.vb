@@ -51,7 +51,7 @@ Public Class KLine
 
     '--- exemple: A0 => RPM ---
     Public Sub ReadA0()
-        Dim resp As String = _form.SendElm("1A80", 2, 1.0F, False, False, False)
+        Dim resp As String = _form.SendElm("010C", 2, 1.0F, False, False, False)
         Dim rpm As Integer = ParseRPM(resp)
     End Sub
 
@@ -101,12 +101,12 @@ Public Class KLine
         ' s'il y a beaucoup d'octets, on les groupe par 2
         For i As Integer = startIdx To resArr.Length - 2 Step 2
             ' Bytes after the 43 header are read in pairs. When there is no 43, IndexOf returns -1
-            ' and pairing starts at the first token.
+            ' and pairing starts at the first token. A 00 00 pair pads the reply and is skipped.
             If i + 1 < resArr.Length Then
                 Dim hi As String = resArr(i)
                 Dim lo As String = resArr(i + 1)
                 Dim dtc As String = ParseDTC(hi, lo)
-                If Not String.IsNullOrEmpty(dtc) Then
+                If Not String.IsNullOrEmpty(dtc) AndAlso dtc <> "P0000" Then
                     dtcList.Add(dtc)
                 End If
             End If

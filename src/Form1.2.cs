@@ -611,67 +611,67 @@ namespace TalneDex
                 string text = Strings.Mid(data, 1, 2);
                 if (Operators.CompareString(text, "P0", true) == 0)
                 {
-                    data = "0" + Strings.Mid(data, 2, 3);
+                    data = "0" + Strings.Mid(data, 3, 3);
                 }
                 else if (Operators.CompareString(text, "P1", true) == 0)
                 {
-                    data = "1" + Strings.Mid(data, 2, 3);
+                    data = "1" + Strings.Mid(data, 3, 3);
                 }
                 else if (Operators.CompareString(text, "P2", true) == 0)
                 {
-                    data = "2" + Strings.Mid(data, 2, 3);
+                    data = "2" + Strings.Mid(data, 3, 3);
                 }
                 else if (Operators.CompareString(text, "P3", true) == 0)
                 {
-                    data = "3" + Strings.Mid(data, 2, 3);
+                    data = "3" + Strings.Mid(data, 3, 3);
                 }
                 else if (Operators.CompareString(text, "C0", true) == 0)
                 {
-                    data = "4" + Strings.Mid(data, 2, 3);
+                    data = "4" + Strings.Mid(data, 3, 3);
                 }
                 else if (Operators.CompareString(text, "C1", true) == 0)
                 {
-                    data = "5" + Strings.Mid(data, 2, 3);
+                    data = "5" + Strings.Mid(data, 3, 3);
                 }
                 else if (Operators.CompareString(text, "C2", true) == 0)
                 {
-                    data = "6" + Strings.Mid(data, 2, 3);
+                    data = "6" + Strings.Mid(data, 3, 3);
                 }
                 else if (Operators.CompareString(text, "C3", true) == 0)
                 {
-                    data = "7" + Strings.Mid(data, 2, 3);
+                    data = "7" + Strings.Mid(data, 3, 3);
                 }
                 else if (Operators.CompareString(text, "B0", true) == 0)
                 {
-                    data = "8" + Strings.Mid(data, 2, 3);
+                    data = "8" + Strings.Mid(data, 3, 3);
                 }
                 else if (Operators.CompareString(text, "B1", true) == 0)
                 {
-                    data = "9" + Strings.Mid(data, 2, 3);
+                    data = "9" + Strings.Mid(data, 3, 3);
                 }
                 else if (Operators.CompareString(text, "B2", true) == 0)
                 {
-                    data = "A" + Strings.Mid(data, 2, 3);
+                    data = "A" + Strings.Mid(data, 3, 3);
                 }
                 else if (Operators.CompareString(text, "B3", true) == 0)
                 {
-                    data = "B" + Strings.Mid(data, 2, 3);
+                    data = "B" + Strings.Mid(data, 3, 3);
                 }
                 else if (Operators.CompareString(text, "U0", true) == 0)
                 {
-                    data = "C" + Strings.Mid(data, 2, 3);
+                    data = "C" + Strings.Mid(data, 3, 3);
                 }
                 else if (Operators.CompareString(text, "U1", true) == 0)
                 {
-                    data = "D" + Strings.Mid(data, 2, 3);
+                    data = "D" + Strings.Mid(data, 3, 3);
                 }
                 else if (Operators.CompareString(text, "U2", true) == 0)
                 {
-                    data = "E" + Strings.Mid(data, 2, 3);
+                    data = "E" + Strings.Mid(data, 3, 3);
                 }
                 else if (Operators.CompareString(text, "U3", true) == 0)
                 {
-                    data = "F" + Strings.Mid(data, 2, 3);
+                    data = "F" + Strings.Mid(data, 3, 3);
                 }
                 else if (Operators.CompareString(text, "FF", true) == 0)
                 {
@@ -688,9 +688,10 @@ namespace TalneDex
                         DiagMode();
                         Tslabel1.Text = "Erasing errors on " + pid1 + " ..";
                         Application.DoEvents();
-                        // Only the second line of the reply (index 1) is searched for "54". If it
-                        // is not found, nothing is reported, but StopBBS still runs.
-                        if (Strings.InStr(Conversions.ToString(NewLateBinding.LateIndexGet(SendElm("0314" + data, 20, 2f).Split(new char[]
+                        // Only the second line of the reply (index 1) is searched for "54"; the
+                        // added carriage return gives an empty or one-line reply an empty second
+                        // line. If it is not found, nothing is reported, but StopBBS still runs.
+                        if (Strings.InStr(Conversions.ToString(NewLateBinding.LateIndexGet((SendElm("0314" + data, 20, 2f) + "\r").Split(new char[]
                         {
                             '\r'
                         }), new object[]
@@ -719,7 +720,7 @@ namespace TalneDex
                         Application.DoEvents();
                         // The multi path adds the A9 prefix and allows a longer reply than the
                         // direct path, 22 instead of 20.
-                        if (Strings.InStr(Conversions.ToString(NewLateBinding.LateIndexGet(SendElm("A90314" + data, 22, 2f).Split(new char[]
+                        if (Strings.InStr(Conversions.ToString(NewLateBinding.LateIndexGet((SendElm("A90314" + data, 22, 2f) + "\r").Split(new char[]
                         {
                             '\r'
                         }), new object[]
@@ -749,11 +750,11 @@ namespace TalneDex
         /// <summary>
         /// Sends the raw text in TextBox1 on 7E2/7EA and logs each reply line with its index. The
         /// last line after the final carriage return is not logged, since the loop stops at
-        /// UBound-1.
+        /// UBound-1; an empty reply logs nothing.
         /// </summary>
         private void Button33_Click(object sender, EventArgs e)
         {
-            Array array = null;
+            Array array = new string[0];
             if (SerialPort1.IsOpen)
             {
                 PaniBBSMode("", "");
@@ -898,9 +899,9 @@ namespace TalneDex
                         '\r'
                     });
                 }
-                // Success is judged from the second reply line containing "70". On failure the
-                // label is left as it was.
-                if (Strings.InStr(Conversions.ToString(NewLateBinding.LateIndexGet(array, new object[]
+                // Success is judged from the second reply line containing "70". On failure, or
+                // with no second line, the label is left as it was.
+                if (array != null && array.Length > 1 && Strings.InStr(Conversions.ToString(NewLateBinding.LateIndexGet(array, new object[]
                 {
                     1
                 }, null)), "70", CompareMethod.Text) != 0)
@@ -930,7 +931,7 @@ namespace TalneDex
                      '\r'
                     });
                 }
-                if (Strings.InStr(Conversions.ToString(NewLateBinding.LateIndexGet(array, new object[]
+                if (array != null && array.Length > 1 && Strings.InStr(Conversions.ToString(NewLateBinding.LateIndexGet(array, new object[]
                 {
                     1
                 }, null)), "70", CompareMethod.Text) != 0)

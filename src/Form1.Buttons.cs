@@ -18,7 +18,7 @@ public partial class Form1
             var endHex = (float)Conversion.Val("&h" + TextBox15.Text);
 
             // The checked casts and the checked loop turn an out-of-range bound into an
-            // OverflowException, which ends the sweep through the catch.
+            // OverflowException, which ends the sweep through the catch, where it is shown.
             var startRound = checked((int)Math.Round(startHex));
             var endRound = checked((int)Math.Round(endHex));
 
@@ -60,6 +60,7 @@ public partial class Form1
         }
         catch (Exception ex)
         {
+            Interaction.MsgBox(ex.Message, MsgBoxStyle.OkOnly, null);
         }
     }
 
@@ -634,7 +635,7 @@ public partial class Form1
             // The link is copied to the clipboard before it is opened, so the user still has it if
             // the browser does not start. Either failure is shown in a message box.
             My.MyProject.Computer.Clipboard.SetText(url);
-            System.Diagnostics.Process.Start(url);
+            System.Diagnostics.Process.Start(new System.Diagnostics.ProcessStartInfo(url) { UseShellExecute = true });
         }
         catch (Exception ex)
         {

@@ -27,6 +27,11 @@ namespace TalneDex.Tests
             Assert.Equal(new[] { "atsh7E2", "atcra7EA", "03300200" }, bench.Sent);
             Assert.Equal("OK", f.Label28.Text.Trim());
             Assert.False(f.AliveTimer.Enabled);
+
+            // An adapter that does not answer: the session still ends.
+            bench.Mark();
+            bench.Silent(() => f.Fan1On.Checked = true);
+            Assert.Equal(new[] { "atsh7E2", "atcra7EA", "0430020701", "0120" }, bench.Sent);
         }
 
         [Fact]

@@ -65,6 +65,24 @@ namespace TalneDex.Tests
             mark = File.ReadAllLines(log).Length;
         }
 
+        /// <summary>
+        /// Runs act with the stand-in stopped, as an adapter that does not answer, then lets it
+        /// read and log what was sent meanwhile.
+        /// </summary>
+        public void Silent(Action act)
+        {
+            Process.Start("kill", "-STOP " + stub.Id).WaitForExit();
+            try
+            {
+                act();
+            }
+            finally
+            {
+                Process.Start("kill", "-CONT " + stub.Id).WaitForExit();
+                System.Threading.Thread.Sleep(500);
+            }
+        }
+
         /// <summary>Opens page index of TabControl1 as a click on its tab does.</summary>
         public void Tab(int index)
         {

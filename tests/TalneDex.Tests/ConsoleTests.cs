@@ -82,13 +82,16 @@ namespace TalneDex.Tests
         }
 
         [Fact]
-        public void ARequestTheStandInDoesNotKnowLogsNoData()
+        public void ARequestTheStandInDoesNotKnowLogsNoDataAndNoAnswerLogsNothing()
         {
             using var bench = new Bench("console2.json");
             bench.Tab(5);
             bench.Form.TextBox1.Text = "0322F190";
             bench.Form.Button33.PerformClick();
             Assert.Contains("d(1) = NO DATA", bench.Form.RichTextBox1.Text);
+            string log = bench.Form.RichTextBox1.Text;
+            bench.Silent(bench.Form.Button33.PerformClick);
+            Assert.Equal(log, bench.Form.RichTextBox1.Text);
         }
     }
 }

@@ -33,6 +33,13 @@ namespace TalneDex.Tests
             Assert.Equal("All Errors deleted", Listed(bench).Last());
             Assert.Same(Resources.engine_off, bench.Form.PictureBox6.Image);
             Assert.Equal(new[] { "atsh7E2", "atcra7EA", "021081", "0314FF00", "0120" }, bench.Sent);
+
+            // An adapter that does not answer: nothing is said deleted, and the session still ends.
+            int listed = Listed(bench).Length;
+            bench.Mark();
+            bench.Silent(() => bench.Call("Button32_Click"));
+            Assert.Equal(listed, Listed(bench).Length);
+            Assert.Equal(new[] { "atsh7E2", "atcra7EA", "021081", "0314FF00", "0120" }, bench.Sent);
         }
 
         [Fact]

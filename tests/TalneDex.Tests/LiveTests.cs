@@ -121,10 +121,12 @@ namespace TalneDex.Tests
                 bench.Call("Button83_Click_1");
                 string[] lines = File.ReadAllLines(path);
                 Assert.Equal("MUL FLAMES 0=0;Standard frame;Data frame;00000018;11 22 33 44 55 66 77 88;50;", lines[0]);
-                foreach (string id in new[] { "024", "080", "100", "110", "300" })
+                // Each id's frame repeats: it is read twice and written once.
+                foreach (string id in new[] { "018", "024", "080", "100", "110", "300" })
                 {
-                    Assert.Contains(lines, l => l.Contains(";00000" + id + ";"));
+                    Assert.Single(lines, l => l.Contains(";00000" + id + ";"));
                 }
+                Assert.Equal(6 * 2 + 1, bench.Sent.Count(l => l == "ATMA"));
                 Assert.DoesNotContain(lines, l => l.Contains(";00000020;"));
             }
             finally

@@ -121,7 +121,7 @@ namespace TalneDex
 
         /// <summary>
         /// Whether a reply starts with the positive service byte `positive` (the request's service
-        /// + 0x40, e.g. "71" for 31), as the pattern judges replies.
+        /// + 0x40, e.g. "71" for 31).
         /// </summary>
         private static bool IsPositive(string reply, string positive)
         {

@@ -3,7 +3,7 @@ using Xunit;
 
 namespace TalneDex.Tests
 {
-    /// <summary>The adapter console on tab 5 (issue 3), against scenarios/console2.json.</summary>
+    /// <summary>The adapter console on tab 5, against scenarios/console2.json.</summary>
     public class ConsoleTests
     {
         [Fact]

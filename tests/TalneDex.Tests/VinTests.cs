@@ -5,7 +5,7 @@ using Xunit;
 
 namespace TalneDex.Tests
 {
-    /// <summary>VIN reads, the registration check and the report (issue 4), on tab 1.</summary>
+    /// <summary>VIN reads, the registration check and the report, on tab 1.</summary>
     public class VinTests
     {
         private static void AssertLocked(Form1 f)

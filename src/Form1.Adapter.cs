@@ -254,14 +254,14 @@ namespace TalneDex
             if (SerialPort1.IsOpen)
             {
                 PaniBBSMode("7E4", "7EC");
-                string text = SendElm("021001", 18, 1f);
+                SendElm("021001", 18, 1f);
                 Thread.Sleep(300);
-                text = SendElm("031A9000", 24, 1f);
-                GlobalVariables.debug = GlobalVariables.debug + text + "\r\n";
-                RichTextBox1.Text = text + "\r\n";
+                string reply = SendElm("031A9000", 24, 1f);
+                GlobalVariables.debug = GlobalVariables.debug + reply + "\r\n";
+                RichTextBox1.Text = reply + "\r\n";
                 Thread.Sleep(300);
-                text = SendElm("0120", 13, 1f);
-                GlobalVariables.debug = GlobalVariables.debug + text + "\r\n";
+                reply = SendElm("0120", 13, 1f);
+                GlobalVariables.debug = GlobalVariables.debug + reply + "\r\n";
             }
         }
     }

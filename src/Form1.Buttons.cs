@@ -13,18 +13,18 @@ public partial class Form1
         {
             TextBox14.Text = "00";
             // Conversion.Val reads the "&h" prefix as hexadecimal, so both boxes hold hex bounds.
-            // For "10" to "1F", Count runs from 16 to 31.
-            var startHex = (float)Conversion.Val("&h" + TextBox16.Text);
-            var endHex = (float)Conversion.Val("&h" + TextBox15.Text);
+            // For "10" to "1F", value runs from 16 to 31.
+            var startValue = (float)Conversion.Val("&h" + TextBox16.Text);
+            var endValue = (float)Conversion.Val("&h" + TextBox15.Text);
 
             // The checked casts and the checked loop turn an out-of-range bound into an
             // OverflowException, which ends the sweep through the catch, where it is shown.
-            var startRound = checked((int)Math.Round(startHex));
-            var endRound = checked((int)Math.Round(endHex));
+            var first = checked((int)Math.Round(startValue));
+            var last = checked((int)Math.Round(endValue));
 
             checked
             {
-                for (var Count = startRound; Count <= endRound; Count++)
+                for (var value = first; value <= last; value++)
                 {
                     // The 100 ms pause spaces out successive requests to the adapter. DoEvents at
                     // the end of each pass keeps the form painting during the sweep.
@@ -33,25 +33,25 @@ public partial class Form1
                     // Conversion.Hex gives no leading zero, so values below 16 are padded. For
                     // example, 10 gives "A", which becomes "0A". Values of 256 and above give
                     // three digits and are left as they are.
-                    var hexCnz = Conversion.Hex(Count);
-                    if (Strings.Len(hexCnz) < 2)
-                        hexCnz = "0" + hexCnz;
-                    TextBox14.Text = hexCnz;
-                    string temp;
-                    // An empty prefix box sends only the two swept digits. Otherwise the swept
-                    // byte goes after the prefix, and a non-empty TextBox59 is appended after it.
+                    var hexByte = Conversion.Hex(value);
+                    if (Strings.Len(hexByte) < 2)
+                        hexByte = "0" + hexByte;
+                    TextBox14.Text = hexByte;
+                    string request;
+                    // The request is the prefix in TextBox21 (which may be empty), the swept byte,
+                    // then TextBox59 when it is not empty.
                     if (string.Equals(TextBox21.Text, "", StringComparison.OrdinalIgnoreCase))
-                        temp = TextBox14.Text;
+                        request = TextBox14.Text;
                     else
-                        temp = TextBox21.Text + TextBox14.Text;
+                        request = TextBox21.Text + TextBox14.Text;
 
-                    string cnz;
+                    string reply;
                     if (!string.Equals(TextBox59.Text, "", StringComparison.OrdinalIgnoreCase))
-                        cnz = SendElm(temp + TextBox59.Text, 12, 1f);
+                        reply = SendElm(request + TextBox59.Text, 12, 1f);
                     else
-                        cnz = SendElm(temp, 12, 1f);
+                        reply = SendElm(request, 12, 1f);
 
-                    RichTextBox1.Text += cnz;
+                    RichTextBox1.Text += reply;
                     RichTextBox1.SelectionStart = RichTextBox1.TextLength;
                     RichTextBox1.ScrollToCaret();
                     Application.DoEvents();
@@ -64,7 +64,7 @@ public partial class Form1
         }
     }
 
-    private void Timer1_Tick(object? sender, EventArgs e)
+    private void Timer1_Tick(object sender, EventArgs e)
     {
         // Live readings are polled only while CheckBox2 is also checked. Models 4 and 5 are read
         // through FA0 and all others through PID100.
@@ -81,7 +81,7 @@ public partial class Form1
         }
     }
 
-    private void CheckBox1_CheckedChanged(object? sender, EventArgs e)
+    private void CheckBox1_CheckedChanged(object sender, EventArgs e)
     {
         if (CheckBox1.Checked)
             return;
@@ -115,7 +115,7 @@ public partial class Form1
 
     private void Timer3_Tick(object sender, EventArgs e)
     {
-        if (CheckBox3.Checked & CheckBox2.Checked)
+        if (CheckBox3.Checked && CheckBox2.Checked)
         {
             PID80();
         }
@@ -145,21 +145,19 @@ public partial class Form1
     {
         if (SerialPort1.IsOpen)
         {
-            var value = Mypid("080", 16, 2f);
+            var frame = Mypid("080", 16, 2f);
             // The raw reply is kept in PID80R so Button28 can add it to the report link.
-            GlobalVariables.PID80R = value;
+            GlobalVariables.PID80R = frame;
 
             // Mid is 1-based. Characters 11-14 are taken as a four-digit hex field, so "01F4"
             // shows 500. Characters 1-2 are taken as a single hex byte.
-            var hexLocal = Strings.Mid(value, 11, 4);
-            TextBox25.Text = Conversion.Val("&h" + hexLocal).ToString();
+            TextBox25.Text = Conversion.Val("&h" + Strings.Mid(frame, 11, 4)).ToString();
 
-            var hexLoad = Strings.Mid(value, 1, 2);
-            TextBox23.Text = Conversion.Val("&h" + hexLoad).ToString();
+            TextBox23.Text = Conversion.Val("&h" + Strings.Mid(frame, 1, 2)).ToString();
         }
     }
 
-    private void TabControl1_Click(object? sender, EventArgs e)
+    private void TabControl1_Click(object sender, EventArgs e)
     {
         Tslabel1.Text = "";
         // Each tab enables only the timers it polls with and disables the rest, so readings stop
@@ -272,7 +270,7 @@ public partial class Form1
                 break;
 
             case 4:
-                if (GlobalVariables.bike == 4 | GlobalVariables.bike == 5)
+                if (GlobalVariables.bike is 4 or 5)
                 {
                     GroupBox40.Visible = true;
                     GroupBox39.Visible = false;
@@ -330,12 +328,12 @@ public partial class Form1
         }
     }
 
-    private void Button21_Click(object? sender, EventArgs e)
+    private void Button21_Click(object sender, EventArgs e)
     {
         kMs();
     }
 
-    private void Button13_Click(object? sender, EventArgs e)
+    private void Button13_Click(object sender, EventArgs e)
     {
         if (string.Equals(GlobalVariables.Model, "12BS", StringComparison.OrdinalIgnoreCase))
         {
@@ -393,7 +391,7 @@ public partial class Form1
         }
     }
 
-    private void Button14_Click(object? sender, EventArgs e)
+    private void Button14_Click(object sender, EventArgs e)
     {
         switch (GlobalVariables.bike)
         {
@@ -444,7 +442,7 @@ public partial class Form1
         }
     }
 
-    private void Button15_Click(object? sender, EventArgs e)
+    private void Button15_Click(object sender, EventArgs e)
     {
         if (GlobalVariables.bike == 7)
         {
@@ -470,33 +468,33 @@ public partial class Form1
             // Each of the three commands is followed by a 300 ms pause so the ECU can answer
             // before the next one. Replies after the first are appended to the debug log. The
             // method always returns null.
-            var test = SendElm("021001", 18, 1f);
+            SendElm("021001", 18, 1f);
             Thread.Sleep(300);
-            test = SendElm("0431230100", 24, 1f);
-            GlobalVariables.debug = GlobalVariables.debug + test + "\r\n";
+            var reply = SendElm("0431230100", 24, 1f);
+            GlobalVariables.debug = GlobalVariables.debug + reply + "\r\n";
             Thread.Sleep(300);
-            test = SendElm("023323", 18, 1f);
-            GlobalVariables.debug = GlobalVariables.debug + test + "\r\n";
+            reply = SendElm("023323", 18, 1f);
+            GlobalVariables.debug = GlobalVariables.debug + reply + "\r\n";
             Thread.Sleep(300);
         }
 
         return default;
     }
 
-    private void Button16_Click(object? sender, EventArgs e)
+    private void Button16_Click(object sender, EventArgs e)
     {
-        if (GlobalVariables.bike == 6 | GlobalVariables.bike == 7)
+        if (GlobalVariables.bike is 6 or 7)
         {
             Myreset("6c00202000000000", 5);
         }
 
-        if (GlobalVariables.bike == 1 | GlobalVariables.bike == 2 | GlobalVariables.bike == 3)
+        if (GlobalVariables.bike is 1 or 2 or 3)
         {
             Myreset("6c40002000000000", 5);
         }
     }
 
-    private void Button22_Click(object? sender, EventArgs e)
+    private void Button22_Click(object sender, EventArgs e)
     {
         if (GlobalVariables.bike == 4)
         {
@@ -601,20 +599,20 @@ public partial class Form1
         }
     }
 
-    private void Button28_Click(object? sender, EventArgs e)
+    private void Button28_Click(object sender, EventArgs e)
     {
         try
         {
-            var temp = "";
+            var flags = "";
             // The oil flag is written first and the desmo flag appended, so with one of each pair
             // checked the result looks like "OIL1_DES0".
-            if (CheckBox4.Checked) temp = "OIL1";
-            if (CheckBox6.Checked) temp = "OIL0";
-            if (CheckBox5.Checked) temp += "_DES1";
-            if (CheckBox7.Checked) temp += "_DES0";
+            if (CheckBox4.Checked) flags = "OIL1";
+            if (CheckBox6.Checked) flags = "OIL0";
+            if (CheckBox5.Checked) flags += "_DES1";
+            if (CheckBox7.Checked) flags += "_DES0";
 
-            // When only Label24 has text, this marks the ECU part of the report as missing rather
-            // than leaving the field blank.
+            // When Label20 is empty and Label24 has text, this marks the ECU part of the report as
+            // missing rather than leaving the field blank.
             if (string.Equals(Label20.Text, "", StringComparison.OrdinalIgnoreCase) &&
                 !string.Equals(Label24.Text, "", StringComparison.OrdinalIgnoreCase))
                 Label20.Text = "No ecu data";
@@ -622,15 +620,14 @@ public partial class Form1
             // Fields are joined with ": " in a fixed order, and the stored raw replies are tagged
             // 300_, 18_, 80_ and 100_. Readings that were never polled go in as whatever PIDxxxR
             // holds.
-            var url = "" +
-                      "https://diag.example/report.php?Lic=: " +
+            var url = "https://diag.example/report.php?Lic=: " +
                       Label20.Text + ": " +
                       Label22.Text + ": " +
                       Label18.Text + ": " +
                       Label24.Text + ": 300_" + GlobalVariables.PID300R + ": 18_" + GlobalVariables.PID18R +
                       ": 80_" + GlobalVariables.PID80R + ": 100_" + GlobalVariables.PID100R + ": Global_" +
                       GlobalVariables.report +
-                      ": " + Label29.Text + " " + temp + "&UID=" + GetDriveSerialNumber();
+                      ": " + Label29.Text + " " + flags + "&UID=" + GetDriveSerialNumber();
 
             // The link is copied to the clipboard before it is opened, so the user still has it if
             // the browser does not start. Either failure is shown in a message box.
@@ -643,14 +640,14 @@ public partial class Form1
         }
     }
 
-    private void Button30_Click(object? sender, EventArgs e)
+    private void Button30_Click(object sender, EventArgs e)
     {
-        var cnz = SendElm("atsh" + TextBox28.Text, 11, 1f);
-        RichTextBox1.Text += cnz + "\r\n";
+        var reply = SendElm("atsh" + TextBox28.Text, 11, 1f);
+        RichTextBox1.Text += reply + "\r\n";
         // The receive filter is the header plus 8. For TextBox28 = "7E0", 0x7E0 + 8 = 0x7E8, so
         // the ECU's reply on "7E8" is accepted.
-        cnz = SendElm("atcra" + Conversion.Hex(Conversion.Val("&h" + TextBox28.Text) + 8.0), 11, 1f);
-        RichTextBox1.Text += cnz + "\r\n";
+        reply = SendElm("atcra" + Conversion.Hex(Conversion.Val("&h" + TextBox28.Text) + 8.0), 11, 1f);
+        RichTextBox1.Text += reply + "\r\n";
     }
 
     private void Button31_Click(object sender, EventArgs e)
@@ -658,26 +655,26 @@ public partial class Form1
         // Button31's caption is set by initpid, so this parses the request and reply IDs from it.
         // For "DTC on 7E2:7EA", Mid is 1-based: characters 8-10 give "7E2" and characters 12-14
         // give "7EA". Changing the caption format in initpid changes what is read here.
-        var strData = Strings.Mid(Button31.Text, 8, 3);
-        var strData2 = Strings.Mid(Button31.Text, 12, 3);
+        var tx = Strings.Mid(Button31.Text, 8, 3);
+        var rx = Strings.Mid(Button31.Text, 12, 3);
         // Models 6 and 7 use MultiDTC and ignore the parsed IDs. Every other listed model reads
         // codes on the pair taken from the caption.
         switch (GlobalVariables.bike)
         {
             case 1:
-                PaniDTC(strData, strData2);
+                PaniDTC(tx, rx);
                 break;
             case 2:
-                PaniDTC(strData, strData2);
+                PaniDTC(tx, rx);
                 break;
             case 3:
-                PaniDTC(strData, strData2);
+                PaniDTC(tx, rx);
                 break;
             case 4:
-                PaniDTC(strData, strData2);
+                PaniDTC(tx, rx);
                 break;
             case 5:
-                PaniDTC(strData, strData2);
+                PaniDTC(tx, rx);
                 break;
             case 6:
                 MultiDTC();
@@ -686,7 +683,7 @@ public partial class Form1
                 MultiDTC();
                 break;
             case 8:
-                PaniDTC(strData, strData2);
+                PaniDTC(tx, rx);
                 break;
         }
     }

@@ -1,7 +1,6 @@
 using System;
 using System.Diagnostics;
 using System.Windows.Forms;
-using Microsoft.VisualBasic;
 
 namespace TalneDex
 {
@@ -13,19 +12,19 @@ namespace TalneDex
         /// </summary>
         private void Button106_Click(object sender, EventArgs e)
         {
-            if (SerialPort1.IsOpen == true)
+            if (SerialPort1.IsOpen)
             {
                 PaniBBSMode("7e3", "7EB");
-                string RPMoutput = SendElm("021001", 18, 1f);
+                SendElm("021001", 18, 1f);
                 System.Threading.Thread.Sleep(300);
-                // The first reply is overwritten without being logged, so only the second and
-                // third replies reach the debug log.
-                RPMoutput = SendElm("031A9000", 24, 1f);
-                GlobalVariables.debug = GlobalVariables.debug + RPMoutput + "\r\n";
-                RichTextBox1.Text = RPMoutput + "\r\n";
+                // The first reply is not logged, so only the second and third replies reach the
+                // debug log.
+                string reply = SendElm("031A9000", 24, 1f);
+                GlobalVariables.debug = GlobalVariables.debug + reply + "\r\n";
+                RichTextBox1.Text = reply + "\r\n";
                 System.Threading.Thread.Sleep(300);
-                RPMoutput = SendElm("0120", 13, 1f);
-                GlobalVariables.debug = GlobalVariables.debug + RPMoutput + "\r\n";
+                reply = SendElm("0120", 13, 1f);
+                GlobalVariables.debug = GlobalVariables.debug + reply + "\r\n";
                 System.Threading.Thread.Sleep(300);
             }
         }

@@ -49,7 +49,7 @@ namespace TalneDex
 
         /// <summary>
         /// The open step before EasyReset: opens the diagnostic session of the model 2 module on
-        /// 500/510 with DiagMode, as E7smInitsession opens model 3's.
+        /// 500/510 with DiagMode.
         /// </summary>
         private void EasyDown1()
         {
@@ -61,8 +61,8 @@ namespace TalneDex
         }
 
         /// <summary>
-        /// Starts routine `code` on the model 2 module (500/510), "02 31 code", within the session
-        /// that EasyDown1 opens and EasyDown2 ends: 04 service, 05 desmo, 07 PIN, 08 keys.
+        /// Starts routine `code` on the model 2 module (500/510), "02 31 code": 04 service, 07 PIN
+        /// and 08 keys within the session that EasyDown1 opens and EasyDown2 ends, 05 desmo alone.
         /// </summary>
         private void EasyReset(string code)
         {
@@ -83,9 +83,10 @@ namespace TalneDex
         }
 
         /// <summary>
-        /// Starts routine `code` on the model 3 module (7E2/7EA), "02 31 code", within the session
-        /// that E7smInitsession opens and E7smEndsession ends: 04 service (Button13), 05 desmo
-        /// (Button14), 07 PIN (Button22), 08 keys (Button81).
+        /// Starts routine `code` on the model 3 module (7E2/7EA), "02 31 code", between
+        /// E7smInitsession and E7smEndsession, each of which opens (10 01) and stops (20) a
+        /// session: 04 service (Button13), 05 desmo (Button14), 07 PIN (Button22), 08 keys
+        /// (Button81).
         /// </summary>
         private void E7sm(string code)
         {

@@ -608,72 +608,72 @@ namespace TalneDex
                     pid1 = "7E2";
                     pid2 = "7EA";
                 }
-                string text = Strings.Mid(data, 1, 2);
-                if (Operators.CompareString(text, "P0", true) == 0)
+                string prefix = Strings.Mid(data, 1, 2);
+                if (Operators.CompareString(prefix, "P0", true) == 0)
                 {
                     data = "0" + Strings.Mid(data, 3, 3);
                 }
-                else if (Operators.CompareString(text, "P1", true) == 0)
+                else if (Operators.CompareString(prefix, "P1", true) == 0)
                 {
                     data = "1" + Strings.Mid(data, 3, 3);
                 }
-                else if (Operators.CompareString(text, "P2", true) == 0)
+                else if (Operators.CompareString(prefix, "P2", true) == 0)
                 {
                     data = "2" + Strings.Mid(data, 3, 3);
                 }
-                else if (Operators.CompareString(text, "P3", true) == 0)
+                else if (Operators.CompareString(prefix, "P3", true) == 0)
                 {
                     data = "3" + Strings.Mid(data, 3, 3);
                 }
-                else if (Operators.CompareString(text, "C0", true) == 0)
+                else if (Operators.CompareString(prefix, "C0", true) == 0)
                 {
                     data = "4" + Strings.Mid(data, 3, 3);
                 }
-                else if (Operators.CompareString(text, "C1", true) == 0)
+                else if (Operators.CompareString(prefix, "C1", true) == 0)
                 {
                     data = "5" + Strings.Mid(data, 3, 3);
                 }
-                else if (Operators.CompareString(text, "C2", true) == 0)
+                else if (Operators.CompareString(prefix, "C2", true) == 0)
                 {
                     data = "6" + Strings.Mid(data, 3, 3);
                 }
-                else if (Operators.CompareString(text, "C3", true) == 0)
+                else if (Operators.CompareString(prefix, "C3", true) == 0)
                 {
                     data = "7" + Strings.Mid(data, 3, 3);
                 }
-                else if (Operators.CompareString(text, "B0", true) == 0)
+                else if (Operators.CompareString(prefix, "B0", true) == 0)
                 {
                     data = "8" + Strings.Mid(data, 3, 3);
                 }
-                else if (Operators.CompareString(text, "B1", true) == 0)
+                else if (Operators.CompareString(prefix, "B1", true) == 0)
                 {
                     data = "9" + Strings.Mid(data, 3, 3);
                 }
-                else if (Operators.CompareString(text, "B2", true) == 0)
+                else if (Operators.CompareString(prefix, "B2", true) == 0)
                 {
                     data = "A" + Strings.Mid(data, 3, 3);
                 }
-                else if (Operators.CompareString(text, "B3", true) == 0)
+                else if (Operators.CompareString(prefix, "B3", true) == 0)
                 {
                     data = "B" + Strings.Mid(data, 3, 3);
                 }
-                else if (Operators.CompareString(text, "U0", true) == 0)
+                else if (Operators.CompareString(prefix, "U0", true) == 0)
                 {
                     data = "C" + Strings.Mid(data, 3, 3);
                 }
-                else if (Operators.CompareString(text, "U1", true) == 0)
+                else if (Operators.CompareString(prefix, "U1", true) == 0)
                 {
                     data = "D" + Strings.Mid(data, 3, 3);
                 }
-                else if (Operators.CompareString(text, "U2", true) == 0)
+                else if (Operators.CompareString(prefix, "U2", true) == 0)
                 {
                     data = "E" + Strings.Mid(data, 3, 3);
                 }
-                else if (Operators.CompareString(text, "U3", true) == 0)
+                else if (Operators.CompareString(prefix, "U3", true) == 0)
                 {
                     data = "F" + Strings.Mid(data, 3, 3);
                 }
-                else if (Operators.CompareString(text, "FF", true) == 0)
+                else if (Operators.CompareString(prefix, "FF", true) == 0)
                 {
                     // Any data starting with "FF" is turned into the full-erase value.
                     data = "FF00";
@@ -691,13 +691,7 @@ namespace TalneDex
                         // Only the second line of the reply (index 1) is searched for "54"; the
                         // added carriage return gives an empty or one-line reply an empty second
                         // line. If it is not found, nothing is reported, but StopBBS still runs.
-                        if (Strings.InStr(Conversions.ToString(NewLateBinding.LateIndexGet((SendElm("0314" + data, 20, 2f) + "\r").Split(new char[]
-                        {
-                            '\r'
-                        }), new object[]
-                        {
-                            1
-                        }, null)), "54", CompareMethod.Text) != 0)
+                        if (Strings.InStr((SendElm("0314" + data, 20, 2f) + "\r").Split('\r')[1], "54", CompareMethod.Text) != 0)
                         {
                             if (Operators.CompareString(data, "FF00", true) == 0)
                             {
@@ -720,13 +714,7 @@ namespace TalneDex
                         Application.DoEvents();
                         // The multi path adds the A9 prefix and allows a longer reply than the
                         // direct path, 22 instead of 20.
-                        if (Strings.InStr(Conversions.ToString(NewLateBinding.LateIndexGet((SendElm("A90314" + data, 22, 2f) + "\r").Split(new char[]
-                        {
-                            '\r'
-                        }), new object[]
-                        {
-                            1
-                        }, null)), "54", CompareMethod.Text) != 0)
+                        if (Strings.InStr((SendElm("A90314" + data, 22, 2f) + "\r").Split('\r')[1], "54", CompareMethod.Text) != 0)
                         {
                             if (Operators.CompareString(data, "FF00", true) == 0)
                             {
@@ -754,27 +742,22 @@ namespace TalneDex
         /// </summary>
         private void Button33_Click(object sender, EventArgs e)
         {
-            Array array = new string[0];
+            string[] lines = new string[0];
             if (SerialPort1.IsOpen)
             {
                 PaniBBSMode("", "");
-                string text = SendElm(TextBox1.Text, 200, 3f);
-                if (Operators.CompareString(text, "", true) != 0)
+                string reply = SendElm(TextBox1.Text, 200, 3f);
+                if (Operators.CompareString(reply, "", true) != 0)
                 {
-                    array = text.Split(new char[]
+                    lines = reply.Split(new char[]
                     {
                         '\r'
                     });
                 }
-                int num = checked(Information.UBound(array, 1) - 1);
-                for (int i = 0; i <= num; i = checked(i + 1))
+                int lastLine = checked(Information.UBound(lines, 1) - 1);
+                for (int i = 0; i <= lastLine; i = checked(i + 1))
                 {
-                    RichTextBox richTextBox = RichTextBox1;
-                    RichTextBox richTextBox3 = richTextBox;
-                    richTextBox.Text = Conversions.ToString(Operators.ConcatenateObject(richTextBox3.Text, Operators.ConcatenateObject(Operators.ConcatenateObject("d(" + Conversions.ToString(i) + ") = ", NewLateBinding.LateIndexGet(array, new object[]
-                    {
-                        i
-                    }, null)), "\r\n")));
+                    RichTextBox1.Text = RichTextBox1.Text + "d(" + Conversions.ToString(i) + ") = " + lines[i] + "\r\n";
                 }
             }
         }
@@ -782,24 +765,24 @@ namespace TalneDex
         /// <summary>
         /// Opens a diagnostic session. On a 7F reply it tries 1001. If that also gives a negative
         /// reply, it takes a byte from the reply and resends it with 20 01 and 10 01. The sleeps
-        /// and the ReadExisting calls drop late bytes so they do not appear in the next reply.
+        /// and the ReadWaiting calls drop late bytes so they do not appear in the next reply.
         /// </summary>
         private void DiagMode()
         {
             Thread.Sleep(100);
-            string text = SendElm("021081", 16, 1f);
-            if (text.Contains("7F"))
+            string reply = SendElm("021081", 16, 1f);
+            if (reply.Contains("7F"))
             {
                 Thread.Sleep(100);
-                text = SendElm("021001", 16, 1f);
-                if (text.Contains("7F"))
+                reply = SendElm("021001", 16, 1f);
+                if (reply.Contains("7F"))
                 {
                     Thread.Sleep(100);
                     // The byte starts six characters after '7F'; see the example in DashVin.
-                    string pid = text.Substring(checked(Strings.InStr(text, "7F", CompareMethod.Text) + 5), 2);
-                    text = SendElm("032001" + pid, 12, 1f);
+                    string pid = reply.Substring(checked(Strings.InStr(reply, "7F", CompareMethod.Text) + 5), 2);
+                    SendElm("032001" + pid, 12, 1f);
                     Thread.Sleep(100);
-                    text = SendElm("031001" + pid, 12, 1f);
+                    SendElm("031001" + pid, 12, 1f);
                     Thread.Sleep(250);
                     ReadWaiting();
                     Thread.Sleep(250);
@@ -848,7 +831,7 @@ namespace TalneDex
         /// </summary>
         private void StopDiagMode()
         {
-           SendElm("0120", 22, 1f);
+            SendElm("0120", 22, 1f);
             SendElm("atsh7e0", 13, 1f);
             SendElm("atcra7e8", 14, 1f);
         }
@@ -881,30 +864,27 @@ namespace TalneDex
         }
 
         /// <summary>
-        /// Runs a valve actuator step. stp is added after a fixed "0" as a decimal string, so
+        /// Runs a valve actuator step. step is added after a fixed "0" as a decimal string, so
         /// values from 0 to 9 keep the request at its fixed length, while 10 or more makes it one
         /// character longer.
         /// </summary>
-        private void Exvl(int stp)
+        private void Exvl(int step)
         {
             if (SerialPort1.IsOpen)
             {
                 PaniBBSMode("", "");
-                string text = SendElm("043001070" + Conversions.ToString(stp), 15, 1f);
-                Array array = null;
-                if (Operators.CompareString(text, "", true) != 0)
+                string reply = SendElm("043001070" + Conversions.ToString(step), 15, 1f);
+                string[] lines = null;
+                if (Operators.CompareString(reply, "", true) != 0)
                 {
-                    array = text.Split(new char[]
+                    lines = reply.Split(new char[]
                     {
                         '\r'
                     });
                 }
                 // Success is judged from the second reply line containing "70". On failure, or
                 // with no second line, the label is left as it was.
-                if (array != null && array.Length > 1 && Strings.InStr(Conversions.ToString(NewLateBinding.LateIndexGet(array, new object[]
-                {
-                    1
-                }, null)), "70", CompareMethod.Text) != 0)
+                if (lines != null && lines.Length > 1 && Strings.InStr(lines[1], "70", CompareMethod.Text) != 0)
                 {
                     Tslabel1.Text = "Success";
                     Label28.Text = "             OK             ";
@@ -923,18 +903,15 @@ namespace TalneDex
             {
                 PaniBBSMode("", "");
 
-                string text = SendElm("0430020701", 15, 1f);
-                Array array = null;
-                if (Operators.CompareString(text, "", true) != 0)
+                string reply = SendElm("0430020701", 15, 1f);
+                string[] lines = null;
+                if (Operators.CompareString(reply, "", true) != 0)
                 {
-                    array = text.Split(new char[]{
+                    lines = reply.Split(new char[]{
                      '\r'
                     });
                 }
-                if (array != null && array.Length > 1 && Strings.InStr(Conversions.ToString(NewLateBinding.LateIndexGet(array, new object[]
-                {
-                    1
-                }, null)), "70", CompareMethod.Text) != 0)
+                if (lines != null && lines.Length > 1 && Strings.InStr(lines[1], "70", CompareMethod.Text) != 0)
                 {
                     Tslabel1.Text = "Success";
                     Label28.Text = "             OK             ";
@@ -1021,9 +998,8 @@ namespace TalneDex
                 if (CheckBox14.Checked)
                 {
                     Tslabel1.Text = "Polling data ..";
-                    int bike = GlobalVariables.bike;
                     // Bike type 3 reads throttle from 024, and the others from 100.
-                    if (bike == 3)
+                    if (GlobalVariables.bike == 3)
                     {
                         TextBox47.Text = Mypid("024", 16, 1f);
                     }
@@ -1040,10 +1016,9 @@ namespace TalneDex
                 if (CheckBox16.Checked)
                 {
                     Tslabel1.Text = "Polling tps data ..";
-                    int bike2 = GlobalVariables.bike;
                     // Bike type 2 reads tps from 024; the others read from 080. PID 024 is also
                     // polled for map data below.
-                    if (bike2 == 2)
+                    if (GlobalVariables.bike == 2)
                     {
                         TextBox57.Text = Mypid("024", 16, 1f);
                     }
@@ -1068,8 +1043,8 @@ namespace TalneDex
         public string HexToString(string hex)
         {
             StringBuilder stringBuilder = new StringBuilder(checked(hex.Length / 2));
-            int num = checked(hex.Length - 2);
-            for (int i = 0; i <= num; i = checked(i + 2))
+            int lastPair = checked(hex.Length - 2);
+            for (int i = 0; i <= lastPair; i = checked(i + 2))
             {
                 stringBuilder.Append(Strings.Chr(Convert.ToByte(hex.Substring(i, 2), 16)));
             }

@@ -40,7 +40,7 @@ namespace TalneDex.Tests
         // Model 1: frame, then the dash service reset with flag false; model 5 with flag true.
         [InlineData("Button13_Click", 1, null, "7DF 6C00001000000000 x5, 7E3 021081, 7E3 03310400, 7E3 0120", "Service reset: success", true)]
         [InlineData("Button13_Click", 5, null, "7E3 021081, 7E3 03310401, 7E3 0120", "Service reset: success", true)]
-        // Model 2: EasyDown1, EasyReset("04"), EasyDown2; model 3: E7sm("04") in its session.
+        // Model 2: EasyDown1, EasyReset("04"), EasyDown2; model 3: E7sm("04") between E7smInitsession and E7smEndsession.
         [InlineData("Button13_Click", 2, null, "500 021081, 500 023104, 500 0120", "Reset 04: success", true)]
         [InlineData("Button13_Click", 3, null, "7E2 021001, 7E2 0120, 7E2 023104, 7E2 021001, 7E2 0120", "Reset 04: success", true)]
         // Model 8: EasyDown1, then ServiceDASHReset2; Button80 runs the latter alone.

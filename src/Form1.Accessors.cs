@@ -32,7 +32,7 @@ namespace TalneDex
                 // The delegate is built once and used for both the remove and the add. A delegate
                 // to the same instance method compares equal, so the -= reliably finds the
                 // subscription the earlier assignment made.
-                global::System.EventHandler value2 = Button36_Click_1;
+                global::System.EventHandler handler = Button36_Click_1;
                 global::System.Windows.Forms.Button button = _Button36;
                 // The old control is checked for null because the first assignment has no earlier
                 // control. Assigning null later is also allowed: it removes the handler from the
@@ -44,7 +44,7 @@ namespace TalneDex
                     // Button36_Click_1 after it has been swapped out. It would also keep this form
                     // reachable through the event, and the click could run the same code for a
                     // control the form no longer shows.
-                    button.Click -= value2;
+                    button.Click -= handler;
                 }
                 // The field is written between the detach and the attach. That order keeps every
                 // non-null button the field ever held subscribed at most once, at the moment the
@@ -55,7 +55,7 @@ namespace TalneDex
                 // added again, so it ends up attached exactly once, never twice.
                 if (button != null)
                 {
-                    button.Click += value2;
+                    button.Click += handler;
                 }
             }
         }
@@ -78,17 +78,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button25_Click_1;
+                global::System.EventHandler handler = Button25_Click_1;
                 global::System.Windows.Forms.Button button = _Button25;
                 if (button != null)
                 {
-                    button.Click -= value2;
+                    button.Click -= handler;
                 }
                 _Button25 = value;
                 button = _Button25;
                 if (button != null)
                 {
-                    button.Click += value2;
+                    button.Click += handler;
                 }
             }
         }
@@ -102,17 +102,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button24_Click_1;
+                global::System.EventHandler handler = Button24_Click_1;
                 global::System.Windows.Forms.Button button = _Button24;
                 if (button != null)
                 {
-                    button.Click -= value2;
+                    button.Click -= handler;
                 }
                 _Button24 = value;
                 button = _Button24;
                 if (button != null)
                 {
-                    button.Click += value2;
+                    button.Click += handler;
                 }
             }
         }
@@ -126,17 +126,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button23_Click_1;
+                global::System.EventHandler handler = Button23_Click_1;
                 global::System.Windows.Forms.Button button = _Button23;
                 if (button != null)
                 {
-                    button.Click -= value2;
+                    button.Click -= handler;
                 }
                 _Button23 = value;
                 button = _Button23;
                 if (button != null)
                 {
-                    button.Click += value2;
+                    button.Click += handler;
                 }
             }
         }
@@ -150,17 +150,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button20_Click_1;
+                global::System.EventHandler handler = Button20_Click_1;
                 global::System.Windows.Forms.Button button = _Button20;
                 if (button != null)
                 {
-                    button.Click -= value2;
+                    button.Click -= handler;
                 }
                 _Button20 = value;
                 button = _Button20;
                 if (button != null)
                 {
-                    button.Click += value2;
+                    button.Click += handler;
                 }
             }
         }
@@ -174,17 +174,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button19_Click_1;
+                global::System.EventHandler handler = Button19_Click_1;
                 global::System.Windows.Forms.Button button = _Button19;
                 if (button != null)
                 {
-                    button.Click -= value2;
+                    button.Click -= handler;
                 }
                 _Button19 = value;
                 button = _Button19;
                 if (button != null)
                 {
-                    button.Click += value2;
+                    button.Click += handler;
                 }
             }
         }
@@ -235,17 +235,17 @@ namespace TalneDex
             {
                 // This delegate targets RadioButton7_CheckedChanged. Any search for what handles
                 // StepperOff has to look under that name.
-                global::System.EventHandler value2 = RadioButton7_CheckedChanged;
+                global::System.EventHandler handler = RadioButton7_CheckedChanged;
                 global::System.Windows.Forms.RadioButton radioButton = _StepperOff;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged -= value2;
+                    radioButton.CheckedChanged -= handler;
                 }
                 _StepperOff = value;
                 radioButton = _StepperOff;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged += value2;
+                    radioButton.CheckedChanged += handler;
                 }
             }
         }
@@ -261,17 +261,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = StepperOn_CheckedChanged;
+                global::System.EventHandler handler = StepperOn_CheckedChanged;
                 global::System.Windows.Forms.RadioButton radioButton = _StepperOn;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged -= value2;
+                    radioButton.CheckedChanged -= handler;
                 }
                 _StepperOn = value;
                 radioButton = _StepperOn;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged += value2;
+                    radioButton.CheckedChanged += handler;
                 }
             }
         }
@@ -300,17 +300,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = SpeedOff_CheckedChanged;
+                global::System.EventHandler handler = SpeedOff_CheckedChanged;
                 global::System.Windows.Forms.RadioButton radioButton = _SpeedOff;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged -= value2;
+                    radioButton.CheckedChanged -= handler;
                 }
                 _SpeedOff = value;
                 radioButton = _SpeedOff;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged += value2;
+                    radioButton.CheckedChanged += handler;
                 }
             }
         }
@@ -325,17 +325,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = SpeedON_CheckedChanged;
+                global::System.EventHandler handler = SpeedON_CheckedChanged;
                 global::System.Windows.Forms.RadioButton radioButton = _SpeedON;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged -= value2;
+                    radioButton.CheckedChanged -= handler;
                 }
                 _SpeedON = value;
                 radioButton = _SpeedON;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged += value2;
+                    radioButton.CheckedChanged += handler;
                 }
             }
         }
@@ -357,17 +357,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = RpmOff_CheckedChanged;
+                global::System.EventHandler handler = RpmOff_CheckedChanged;
                 global::System.Windows.Forms.RadioButton radioButton = _RpmOff;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged -= value2;
+                    radioButton.CheckedChanged -= handler;
                 }
                 _RpmOff = value;
                 radioButton = _RpmOff;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged += value2;
+                    radioButton.CheckedChanged += handler;
                 }
             }
         }
@@ -382,17 +382,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = RpmOn_CheckedChanged;
+                global::System.EventHandler handler = RpmOn_CheckedChanged;
                 global::System.Windows.Forms.RadioButton radioButton = _RpmOn;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged -= value2;
+                    radioButton.CheckedChanged -= handler;
                 }
                 _RpmOn = value;
                 radioButton = _RpmOn;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged += value2;
+                    radioButton.CheckedChanged += handler;
                 }
             }
         }
@@ -413,17 +413,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = PumpOff_CheckedChanged;
+                global::System.EventHandler handler = PumpOff_CheckedChanged;
                 global::System.Windows.Forms.RadioButton radioButton = _PumpOff;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged -= value2;
+                    radioButton.CheckedChanged -= handler;
                 }
                 _PumpOff = value;
                 radioButton = _PumpOff;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged += value2;
+                    radioButton.CheckedChanged += handler;
                 }
             }
         }
@@ -437,17 +437,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = PumpOn_CheckedChanged;
+                global::System.EventHandler handler = PumpOn_CheckedChanged;
                 global::System.Windows.Forms.RadioButton radioButton = _PumpOn;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged -= value2;
+                    radioButton.CheckedChanged -= handler;
                 }
                 _PumpOn = value;
                 radioButton = _PumpOn;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged += value2;
+                    radioButton.CheckedChanged += handler;
                 }
             }
         }
@@ -468,17 +468,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = VInjOff_CheckedChanged;
+                global::System.EventHandler handler = VInjOff_CheckedChanged;
                 global::System.Windows.Forms.RadioButton radioButton = _VInjOff;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged -= value2;
+                    radioButton.CheckedChanged -= handler;
                 }
                 _VInjOff = value;
                 radioButton = _VInjOff;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged += value2;
+                    radioButton.CheckedChanged += handler;
                 }
             }
         }
@@ -492,17 +492,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = VInjOn_CheckedChanged;
+                global::System.EventHandler handler = VInjOn_CheckedChanged;
                 global::System.Windows.Forms.RadioButton radioButton = _VInjOn;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged -= value2;
+                    radioButton.CheckedChanged -= handler;
                 }
                 _VInjOn = value;
                 radioButton = _VInjOn;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged += value2;
+                    radioButton.CheckedChanged += handler;
                 }
             }
         }
@@ -523,17 +523,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = VBobOff_CheckedChanged;
+                global::System.EventHandler handler = VBobOff_CheckedChanged;
                 global::System.Windows.Forms.RadioButton radioButton = _VBobOff;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged -= value2;
+                    radioButton.CheckedChanged -= handler;
                 }
                 _VBobOff = value;
                 radioButton = _VBobOff;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged += value2;
+                    radioButton.CheckedChanged += handler;
                 }
             }
         }
@@ -548,26 +548,26 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = VBobON_CheckedChanged;
+                global::System.EventHandler handler = VBobON_CheckedChanged;
                 global::System.Windows.Forms.RadioButton radioButton = _VBobON;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged -= value2;
+                    radioButton.CheckedChanged -= handler;
                 }
                 _VBobON = value;
                 radioButton = _VBobON;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged += value2;
+                    radioButton.CheckedChanged += handler;
                 }
             }
         }
 
         /// <summary>
-        /// GroupBox33 is the only group box that subscribes to an event. It wires Enter, which
-        /// Windows Forms raises when focus moves into the box or one of its child controls, not
-        /// when the mouse passes over it. The other group boxes have plain setters and raise
-        /// nothing through these properties.
+        /// GroupBox33 wires Enter, as GroupBox8 and GroupBox50 do, which Windows Forms raises when
+        /// focus moves into the box or one of its child controls, not when the mouse passes over
+        /// it. The other group boxes have plain setters and raise nothing through these
+        /// properties.
         /// </summary>
         internal virtual global::System.Windows.Forms.GroupBox GroupBox33
         {
@@ -577,17 +577,17 @@ namespace TalneDex
             {
                 // This delegate points at GroupBox33_Enter and is used for both the removal and
                 // the re-addition, following the same pattern as the buttons.
-                global::System.EventHandler value2 = GroupBox33_Enter;
+                global::System.EventHandler handler = GroupBox33_Enter;
                 global::System.Windows.Forms.GroupBox groupBox = _GroupBox33;
                 if (groupBox != null)
                 {
-                    groupBox.Enter -= value2;
+                    groupBox.Enter -= handler;
                 }
                 _GroupBox33 = value;
                 groupBox = _GroupBox33;
                 if (groupBox != null)
                 {
-                    groupBox.Enter += value2;
+                    groupBox.Enter += handler;
                 }
             }
         }
@@ -608,17 +608,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = HInjOff_CheckedChanged;
+                global::System.EventHandler handler = HInjOff_CheckedChanged;
                 global::System.Windows.Forms.RadioButton radioButton = _HInjOff;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged -= value2;
+                    radioButton.CheckedChanged -= handler;
                 }
                 _HInjOff = value;
                 radioButton = _HInjOff;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged += value2;
+                    radioButton.CheckedChanged += handler;
                 }
             }
         }
@@ -632,17 +632,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = HInjON_CheckedChanged;
+                global::System.EventHandler handler = HInjON_CheckedChanged;
                 global::System.Windows.Forms.RadioButton radioButton = _HInjON;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged -= value2;
+                    radioButton.CheckedChanged -= handler;
                 }
                 _HInjON = value;
                 radioButton = _HInjON;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged += value2;
+                    radioButton.CheckedChanged += handler;
                 }
             }
         }
@@ -663,17 +663,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = HBobOff_CheckedChanged;
+                global::System.EventHandler handler = HBobOff_CheckedChanged;
                 global::System.Windows.Forms.RadioButton radioButton = _HBobOff;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged -= value2;
+                    radioButton.CheckedChanged -= handler;
                 }
                 _HBobOff = value;
                 radioButton = _HBobOff;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged += value2;
+                    radioButton.CheckedChanged += handler;
                 }
             }
         }
@@ -687,17 +687,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = HBobOn_CheckedChanged;
+                global::System.EventHandler handler = HBobOn_CheckedChanged;
                 global::System.Windows.Forms.RadioButton radioButton = _HBobOn;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged -= value2;
+                    radioButton.CheckedChanged -= handler;
                 }
                 _HBobOn = value;
                 radioButton = _HBobOn;
                 if (radioButton != null)
                 {
-                    radioButton.CheckedChanged += value2;
+                    radioButton.CheckedChanged += handler;
                 }
             }
         }
@@ -750,17 +750,17 @@ namespace TalneDex
             {
                 // The same delegate is used for the removal and the addition, so a replaced box
                 // stops raising TextBox58_TextChanged.
-                global::System.EventHandler value2 = TextBox58_TextChanged;
+                global::System.EventHandler handler = TextBox58_TextChanged;
                 global::System.Windows.Forms.TextBox textBox = _TextBox58;
                 if (textBox != null)
                 {
-                    textBox.TextChanged -= value2;
+                    textBox.TextChanged -= handler;
                 }
                 _TextBox58 = value;
                 textBox = _TextBox58;
                 if (textBox != null)
                 {
-                    textBox.TextChanged += value2;
+                    textBox.TextChanged += handler;
                 }
             }
         }
@@ -824,17 +824,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = TextBox57_TextChanged;
+                global::System.EventHandler handler = TextBox57_TextChanged;
                 global::System.Windows.Forms.TextBox textBox = _TextBox57;
                 if (textBox != null)
                 {
-                    textBox.TextChanged -= value2;
+                    textBox.TextChanged -= handler;
                 }
                 _TextBox57 = value;
                 textBox = _TextBox57;
                 if (textBox != null)
                 {
-                    textBox.TextChanged += value2;
+                    textBox.TextChanged += handler;
                 }
             }
         }
@@ -930,17 +930,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = ComboBox1_SelectedIndexChanged;
+                global::System.EventHandler handler = ComboBox1_SelectedIndexChanged;
                 global::System.Windows.Forms.ComboBox control = _ComboBox1;
                 if (control != null)
                 {
-                    control.SelectedIndexChanged -= value2;
+                    control.SelectedIndexChanged -= handler;
                 }
                 _ComboBox1 = value;
                 control = _ComboBox1;
                 if (control != null)
                 {
-                    control.SelectedIndexChanged += value2;
+                    control.SelectedIndexChanged += handler;
                 }
             }
         }
@@ -951,20 +951,20 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = TabControl1_Click;
-                global::System.Windows.Forms.TabControlEventHandler value3 = TabControl1_Deselected;
+                global::System.EventHandler clickHandler = TabControl1_Click;
+                global::System.Windows.Forms.TabControlEventHandler deselectedHandler = TabControl1_Deselected;
                 global::System.Windows.Forms.TabControl control = _TabControl1;
                 if (control != null)
                 {
-                    control.Click -= value2;
-                    control.Deselected -= value3;
+                    control.Click -= clickHandler;
+                    control.Deselected -= deselectedHandler;
                 }
                 _TabControl1 = value;
                 control = _TabControl1;
                 if (control != null)
                 {
-                    control.Click += value2;
-                    control.Deselected += value3;
+                    control.Click += clickHandler;
+                    control.Deselected += deselectedHandler;
                 }
             }
         }
@@ -989,17 +989,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = GroupBox8_Enter;
+                global::System.EventHandler handler = GroupBox8_Enter;
                 global::System.Windows.Forms.GroupBox control = _GroupBox8;
                 if (control != null)
                 {
-                    control.Enter -= value2;
+                    control.Enter -= handler;
                 }
                 _GroupBox8 = value;
                 control = _GroupBox8;
                 if (control != null)
                 {
-                    control.Enter += value2;
+                    control.Enter += handler;
                 }
             }
         }
@@ -1024,17 +1024,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = CheckBox1_CheckedChanged;
+                global::System.EventHandler handler = CheckBox1_CheckedChanged;
                 global::System.Windows.Forms.CheckBox control = _CheckBox1;
                 if (control != null)
                 {
-                    control.CheckedChanged -= value2;
+                    control.CheckedChanged -= handler;
                 }
                 _CheckBox1 = value;
                 control = _CheckBox1;
                 if (control != null)
                 {
-                    control.CheckedChanged += value2;
+                    control.CheckedChanged += handler;
                 }
             }
         }
@@ -1052,17 +1052,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = TextBox17_TextChanged;
+                global::System.EventHandler handler = TextBox17_TextChanged;
                 global::System.Windows.Forms.TextBox control = _TextBox17;
                 if (control != null)
                 {
-                    control.TextChanged -= value2;
+                    control.TextChanged -= handler;
                 }
                 _TextBox17 = value;
                 control = _TextBox17;
                 if (control != null)
                 {
-                    control.TextChanged += value2;
+                    control.TextChanged += handler;
                 }
             }
         }
@@ -1108,17 +1108,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = CheckBox3_CheckedChanged;
+                global::System.EventHandler handler = CheckBox3_CheckedChanged;
                 global::System.Windows.Forms.CheckBox control = _CheckBox3;
                 if (control != null)
                 {
-                    control.CheckedChanged -= value2;
+                    control.CheckedChanged -= handler;
                 }
                 _CheckBox3 = value;
                 control = _CheckBox3;
                 if (control != null)
                 {
-                    control.CheckedChanged += value2;
+                    control.CheckedChanged += handler;
                 }
             }
         }
@@ -1157,20 +1157,20 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.Windows.Forms.ScrollEventHandler value2 = Superlistbox7_Scroll;
-                global::System.EventHandler value3 = Superlistbox7_SelectedIndexChanged;
+                global::System.Windows.Forms.ScrollEventHandler scrollHandler = Superlistbox7_Scroll;
+                global::System.EventHandler selectedHandler = Superlistbox7_SelectedIndexChanged;
                 Superlistbox control = _Superlistbox7;
                 if (control != null)
                 {
-                    control.Scroll -= value2;
-                    control.SelectedIndexChanged -= value3;
+                    control.Scroll -= scrollHandler;
+                    control.SelectedIndexChanged -= selectedHandler;
                 }
                 _Superlistbox7 = value;
                 control = _Superlistbox7;
                 if (control != null)
                 {
-                    control.Scroll += value2;
-                    control.SelectedIndexChanged += value3;
+                    control.Scroll += scrollHandler;
+                    control.SelectedIndexChanged += selectedHandler;
                 }
             }
         }
@@ -1188,17 +1188,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.Windows.Forms.ScrollEventHandler value2 = Superlistbox8_Scroll;
+                global::System.Windows.Forms.ScrollEventHandler handler = Superlistbox8_Scroll;
                 Superlistbox control = _Superlistbox8;
                 if (control != null)
                 {
-                    control.Scroll -= value2;
+                    control.Scroll -= handler;
                 }
                 _Superlistbox8 = value;
                 control = _Superlistbox8;
                 if (control != null)
                 {
-                    control.Scroll += value2;
+                    control.Scroll += handler;
                 }
             }
         }
@@ -1223,17 +1223,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.Windows.Forms.ScrollEventHandler value2 = Superlistbox9_Scroll;
+                global::System.Windows.Forms.ScrollEventHandler handler = Superlistbox9_Scroll;
                 Superlistbox control = _Superlistbox9;
                 if (control != null)
                 {
-                    control.Scroll -= value2;
+                    control.Scroll -= handler;
                 }
                 _Superlistbox9 = value;
                 control = _Superlistbox9;
                 if (control != null)
                 {
-                    control.Scroll += value2;
+                    control.Scroll += handler;
                 }
             }
         }
@@ -1265,17 +1265,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.Windows.Forms.ScrollEventHandler value2 = Superlistbox10_Scroll;
+                global::System.Windows.Forms.ScrollEventHandler handler = Superlistbox10_Scroll;
                 Superlistbox control = _Superlistbox10;
                 if (control != null)
                 {
-                    control.Scroll -= value2;
+                    control.Scroll -= handler;
                 }
                 _Superlistbox10 = value;
                 control = _Superlistbox10;
                 if (control != null)
                 {
-                    control.Scroll += value2;
+                    control.Scroll += handler;
                 }
             }
         }
@@ -1307,17 +1307,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button34_Click;
+                global::System.EventHandler handler = Button34_Click;
                 global::System.Windows.Forms.Button control = _Button34;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button34 = value;
                 control = _Button34;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -1328,17 +1328,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button98_Click;
+                global::System.EventHandler handler = Button98_Click;
                 global::System.Windows.Forms.Button control = _Button98;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button98 = value;
                 control = _Button98;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -1349,17 +1349,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button99_Click;
+                global::System.EventHandler handler = Button99_Click;
                 global::System.Windows.Forms.Button control = _Button99;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button99 = value;
                 control = _Button99;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -1370,17 +1370,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button101_Click;
+                global::System.EventHandler handler = Button101_Click;
                 global::System.Windows.Forms.Button control = _Button101;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button101 = value;
                 control = _Button101;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -1391,17 +1391,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button102_Click;
+                global::System.EventHandler handler = Button102_Click;
                 global::System.Windows.Forms.Button control = _Button102;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button102 = value;
                 control = _Button102;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -1412,17 +1412,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button103_Click;
+                global::System.EventHandler handler = Button103_Click;
                 global::System.Windows.Forms.Button control = _Button103;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button103 = value;
                 control = _Button103;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -1433,17 +1433,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button92_Click;
+                global::System.EventHandler handler = Button92_Click;
                 global::System.Windows.Forms.Button control = _Button92;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button92 = value;
                 control = _Button92;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -1454,17 +1454,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button100_Click;
+                global::System.EventHandler handler = Button100_Click;
                 global::System.Windows.Forms.Button control = _Button100;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button100 = value;
                 control = _Button100;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -1489,17 +1489,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button31_Click;
+                global::System.EventHandler handler = Button31_Click;
                 global::System.Windows.Forms.Button control = _Button31;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button31 = value;
                 control = _Button31;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -1510,17 +1510,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button32_Click;
+                global::System.EventHandler handler = Button32_Click;
                 global::System.Windows.Forms.Button control = _Button32;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button32 = value;
                 control = _Button32;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -1531,17 +1531,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button35_Click;
+                global::System.EventHandler handler = Button35_Click;
                 global::System.Windows.Forms.Button control = _Button35;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button35 = value;
                 control = _Button35;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -1559,17 +1559,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = ListBox1_SelectedIndexChanged;
+                global::System.EventHandler handler = ListBox1_SelectedIndexChanged;
                 global::System.Windows.Forms.ListBox control = _ListBox1;
                 if (control != null)
                 {
-                    control.SelectedIndexChanged -= value2;
+                    control.SelectedIndexChanged -= handler;
                 }
                 _ListBox1 = value;
                 control = _ListBox1;
                 if (control != null)
                 {
-                    control.SelectedIndexChanged += value2;
+                    control.SelectedIndexChanged += handler;
                 }
             }
         }
@@ -1587,17 +1587,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = CheckBox4_CheckedChanged;
+                global::System.EventHandler handler = CheckBox4_CheckedChanged;
                 global::System.Windows.Forms.CheckBox control = _CheckBox4;
                 if (control != null)
                 {
-                    control.CheckedChanged -= value2;
+                    control.CheckedChanged -= handler;
                 }
                 _CheckBox4 = value;
                 control = _CheckBox4;
                 if (control != null)
                 {
-                    control.CheckedChanged += value2;
+                    control.CheckedChanged += handler;
                 }
             }
         }
@@ -1608,17 +1608,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = CheckBox6_CheckedChanged;
+                global::System.EventHandler handler = CheckBox6_CheckedChanged;
                 global::System.Windows.Forms.CheckBox control = _CheckBox6;
                 if (control != null)
                 {
-                    control.CheckedChanged -= value2;
+                    control.CheckedChanged -= handler;
                 }
                 _CheckBox6 = value;
                 control = _CheckBox6;
                 if (control != null)
                 {
-                    control.CheckedChanged += value2;
+                    control.CheckedChanged += handler;
                 }
             }
         }
@@ -1629,17 +1629,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = CheckBox5_CheckedChanged;
+                global::System.EventHandler handler = CheckBox5_CheckedChanged;
                 global::System.Windows.Forms.CheckBox control = _CheckBox5;
                 if (control != null)
                 {
-                    control.CheckedChanged -= value2;
+                    control.CheckedChanged -= handler;
                 }
                 _CheckBox5 = value;
                 control = _CheckBox5;
                 if (control != null)
                 {
-                    control.CheckedChanged += value2;
+                    control.CheckedChanged += handler;
                 }
             }
         }
@@ -1650,17 +1650,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = CheckBox7_CheckedChanged;
+                global::System.EventHandler handler = CheckBox7_CheckedChanged;
                 global::System.Windows.Forms.CheckBox control = _CheckBox7;
                 if (control != null)
                 {
-                    control.CheckedChanged -= value2;
+                    control.CheckedChanged -= handler;
                 }
                 _CheckBox7 = value;
                 control = _CheckBox7;
                 if (control != null)
                 {
-                    control.CheckedChanged += value2;
+                    control.CheckedChanged += handler;
                 }
             }
         }
@@ -1699,17 +1699,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button28_Click;
+                global::System.EventHandler handler = Button28_Click;
                 global::System.Windows.Forms.Button control = _Button28;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button28 = value;
                 control = _Button28;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -1727,17 +1727,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button13_Click;
+                global::System.EventHandler handler = Button13_Click;
                 global::System.Windows.Forms.Button control = _Button13;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button13 = value;
                 control = _Button13;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -1748,17 +1748,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button14_Click;
+                global::System.EventHandler handler = Button14_Click;
                 global::System.Windows.Forms.Button control = _Button14;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button14 = value;
                 control = _Button14;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -1769,17 +1769,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button15_Click;
+                global::System.EventHandler handler = Button15_Click;
                 global::System.Windows.Forms.Button control = _Button15;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button15 = value;
                 control = _Button15;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -1790,17 +1790,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button16_Click;
+                global::System.EventHandler handler = Button16_Click;
                 global::System.Windows.Forms.Button control = _Button16;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button16 = value;
                 control = _Button16;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -1811,17 +1811,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button22_Click;
+                global::System.EventHandler handler = Button22_Click;
                 global::System.Windows.Forms.Button control = _Button22;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button22 = value;
                 control = _Button22;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -1832,17 +1832,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button80_Click;
+                global::System.EventHandler handler = Button80_Click;
                 global::System.Windows.Forms.Button control = _Button80;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button80 = value;
                 control = _Button80;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -1853,17 +1853,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button81_Click;
+                global::System.EventHandler handler = Button81_Click;
                 global::System.Windows.Forms.Button control = _Button81;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button81 = value;
                 control = _Button81;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -1874,17 +1874,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button87_Click;
+                global::System.EventHandler handler = Button87_Click;
                 global::System.Windows.Forms.Button control = _Button87;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button87 = value;
                 control = _Button87;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -2133,17 +2133,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button85_ContextMenuStripChanged;
+                global::System.EventHandler handler = Button85_ContextMenuStripChanged;
                 global::System.Windows.Forms.Button control = _Button85;
                 if (control != null)
                 {
-                    control.ContextMenuStripChanged -= value2;
+                    control.ContextMenuStripChanged -= handler;
                 }
                 _Button85 = value;
                 control = _Button85;
                 if (control != null)
                 {
-                    control.ContextMenuStripChanged += value2;
+                    control.ContextMenuStripChanged += handler;
                 }
             }
         }
@@ -2175,17 +2175,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button83_Click_1;
+                global::System.EventHandler handler = Button83_Click_1;
                 global::System.Windows.Forms.Button control = _Button83;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button83 = value;
                 control = _Button83;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -2210,17 +2210,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button91_Click;
+                global::System.EventHandler handler = Button91_Click;
                 global::System.Windows.Forms.Button control = _Button91;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button91 = value;
                 control = _Button91;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -2238,17 +2238,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button21_Click;
+                global::System.EventHandler handler = Button21_Click;
                 global::System.Windows.Forms.Button control = _Button21;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button21 = value;
                 control = _Button21;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -2259,17 +2259,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button90_Click;
+                global::System.EventHandler handler = Button90_Click;
                 global::System.Windows.Forms.Button control = _Button90;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button90 = value;
                 control = _Button90;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -2280,17 +2280,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button97_Click;
+                global::System.EventHandler handler = Button97_Click;
                 global::System.Windows.Forms.Button control = _Button97;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button97 = value;
                 control = _Button97;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -2301,17 +2301,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button88_Click;
+                global::System.EventHandler handler = Button88_Click;
                 global::System.Windows.Forms.Button control = _Button88;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button88 = value;
                 control = _Button88;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -2322,17 +2322,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button89_Click;
+                global::System.EventHandler handler = Button89_Click;
                 global::System.Windows.Forms.Button control = _Button89;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button89 = value;
                 control = _Button89;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -2343,17 +2343,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button95_Click;
+                global::System.EventHandler handler = Button95_Click;
                 global::System.Windows.Forms.Button control = _Button95;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button95 = value;
                 control = _Button95;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -2364,17 +2364,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button96_Click;
+                global::System.EventHandler handler = Button96_Click;
                 global::System.Windows.Forms.Button control = _Button96;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button96 = value;
                 control = _Button96;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -2399,17 +2399,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button33_Click;
+                global::System.EventHandler handler = Button33_Click;
                 global::System.Windows.Forms.Button control = _Button33;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button33 = value;
                 control = _Button33;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -2427,17 +2427,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button30_Click;
+                global::System.EventHandler handler = Button30_Click;
                 global::System.Windows.Forms.Button control = _Button30;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button30 = value;
                 control = _Button30;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -2455,17 +2455,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button27_Click;
+                global::System.EventHandler handler = Button27_Click;
                 global::System.Windows.Forms.Button control = _Button27;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button27 = value;
                 control = _Button27;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -2511,17 +2511,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button12_Click;
+                global::System.EventHandler handler = Button12_Click;
                 global::System.Windows.Forms.Button control = _Button12;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button12 = value;
                 control = _Button12;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -2539,17 +2539,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button26_Click;
+                global::System.EventHandler handler = Button26_Click;
                 global::System.Windows.Forms.Button control = _Button26;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button26 = value;
                 control = _Button26;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -2560,17 +2560,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = CheckBox8_CheckedChanged;
+                global::System.EventHandler handler = CheckBox8_CheckedChanged;
                 global::System.Windows.Forms.CheckBox control = _CheckBox8;
                 if (control != null)
                 {
-                    control.CheckedChanged -= value2;
+                    control.CheckedChanged -= handler;
                 }
                 _CheckBox8 = value;
                 control = _CheckBox8;
                 if (control != null)
                 {
-                    control.CheckedChanged += value2;
+                    control.CheckedChanged += handler;
                 }
             }
         }
@@ -2588,17 +2588,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button105_Click;
+                global::System.EventHandler handler = Button105_Click;
                 global::System.Windows.Forms.Button control = _Button105;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button105 = value;
                 control = _Button105;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -2609,17 +2609,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button106_Click;
+                global::System.EventHandler handler = Button106_Click;
                 global::System.Windows.Forms.Button control = _Button106;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button106 = value;
                 control = _Button106;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -2630,17 +2630,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button108_Click;
+                global::System.EventHandler handler = Button108_Click;
                 global::System.Windows.Forms.Button control = _Button108;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button108 = value;
                 control = _Button108;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -2651,17 +2651,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = RichTextBox1_TextChanged;
+                global::System.EventHandler handler = RichTextBox1_TextChanged;
                 global::System.Windows.Forms.RichTextBox control = _RichTextBox1;
                 if (control != null)
                 {
-                    control.TextChanged -= value2;
+                    control.TextChanged -= handler;
                 }
                 _RichTextBox1 = value;
                 control = _RichTextBox1;
                 if (control != null)
                 {
-                    control.TextChanged += value2;
+                    control.TextChanged += handler;
                 }
             }
         }
@@ -2672,17 +2672,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = TabPage1_Click;
+                global::System.EventHandler handler = TabPage1_Click;
                 global::System.Windows.Forms.TabPage control = _TabPage1;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _TabPage1 = value;
                 control = _TabPage1;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -2707,17 +2707,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = TabPage4_Click;
+                global::System.EventHandler handler = TabPage4_Click;
                 global::System.Windows.Forms.TabPage control = _TabPage4;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _TabPage4 = value;
                 control = _TabPage4;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -2763,17 +2763,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Timer1_Tick;
+                global::System.EventHandler handler = Timer1_Tick;
                 global::System.Windows.Forms.Timer control = _Timer1;
                 if (control != null)
                 {
-                    control.Tick -= value2;
+                    control.Tick -= handler;
                 }
                 _Timer1 = value;
                 control = _Timer1;
                 if (control != null)
                 {
-                    control.Tick += value2;
+                    control.Tick += handler;
                 }
             }
         }
@@ -2784,17 +2784,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Timer2_Tick;
+                global::System.EventHandler handler = Timer2_Tick;
                 global::System.Windows.Forms.Timer control = _Timer2;
                 if (control != null)
                 {
-                    control.Tick -= value2;
+                    control.Tick -= handler;
                 }
                 _Timer2 = value;
                 control = _Timer2;
                 if (control != null)
                 {
-                    control.Tick += value2;
+                    control.Tick += handler;
                 }
             }
         }
@@ -2805,17 +2805,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Timer3_Tick;
+                global::System.EventHandler handler = Timer3_Tick;
                 global::System.Windows.Forms.Timer control = _Timer3;
                 if (control != null)
                 {
-                    control.Tick -= value2;
+                    control.Tick -= handler;
                 }
                 _Timer3 = value;
                 control = _Timer3;
                 if (control != null)
                 {
-                    control.Tick += value2;
+                    control.Tick += handler;
                 }
             }
         }
@@ -2826,17 +2826,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Timer4_Tick;
+                global::System.EventHandler handler = Timer4_Tick;
                 global::System.Windows.Forms.Timer control = _Timer4;
                 if (control != null)
                 {
-                    control.Tick -= value2;
+                    control.Tick -= handler;
                 }
                 _Timer4 = value;
                 control = _Timer4;
                 if (control != null)
                 {
-                    control.Tick += value2;
+                    control.Tick += handler;
                 }
             }
         }
@@ -2847,17 +2847,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Timer5_Tick;
+                global::System.EventHandler handler = Timer5_Tick;
                 global::System.Windows.Forms.Timer control = _Timer5;
                 if (control != null)
                 {
-                    control.Tick -= value2;
+                    control.Tick -= handler;
                 }
                 _Timer5 = value;
                 control = _Timer5;
                 if (control != null)
                 {
-                    control.Tick += value2;
+                    control.Tick += handler;
                 }
             }
         }
@@ -2868,17 +2868,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Timer6_Tick;
+                global::System.EventHandler handler = Timer6_Tick;
                 global::System.Windows.Forms.Timer control = _Timer6;
                 if (control != null)
                 {
-                    control.Tick -= value2;
+                    control.Tick -= handler;
                 }
                 _Timer6 = value;
                 control = _Timer6;
                 if (control != null)
                 {
-                    control.Tick += value2;
+                    control.Tick += handler;
                 }
             }
         }
@@ -2889,17 +2889,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = AliveTimer_Tick;
+                global::System.EventHandler handler = AliveTimer_Tick;
                 global::System.Windows.Forms.Timer control = _AliveTimer;
                 if (control != null)
                 {
-                    control.Tick -= value2;
+                    control.Tick -= handler;
                 }
                 _AliveTimer = value;
                 control = _AliveTimer;
                 if (control != null)
                 {
-                    control.Tick += value2;
+                    control.Tick += handler;
                 }
             }
         }
@@ -2910,17 +2910,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Superlistbox1_SelectedIndexChanged;
+                global::System.EventHandler handler = Superlistbox1_SelectedIndexChanged;
                 Superlistbox control = _Superlistbox1;
                 if (control != null)
                 {
-                    control.SelectedIndexChanged -= value2;
+                    control.SelectedIndexChanged -= handler;
                 }
                 _Superlistbox1 = value;
                 control = _Superlistbox1;
                 if (control != null)
                 {
-                    control.SelectedIndexChanged += value2;
+                    control.SelectedIndexChanged += handler;
                 }
             }
         }
@@ -2931,20 +2931,20 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.Windows.Forms.ScrollEventHandler value2 = Superlistbox6_Scroll;
-                global::System.EventHandler value3 = Superlistbox6_SelectedIndexChanged;
+                global::System.Windows.Forms.ScrollEventHandler scrollHandler = Superlistbox6_Scroll;
+                global::System.EventHandler selectedHandler = Superlistbox6_SelectedIndexChanged;
                 Superlistbox control = _Superlistbox6;
                 if (control != null)
                 {
-                    control.Scroll -= value2;
-                    control.SelectedIndexChanged -= value3;
+                    control.Scroll -= scrollHandler;
+                    control.SelectedIndexChanged -= selectedHandler;
                 }
                 _Superlistbox6 = value;
                 control = _Superlistbox6;
                 if (control != null)
                 {
-                    control.Scroll += value2;
-                    control.SelectedIndexChanged += value3;
+                    control.Scroll += scrollHandler;
+                    control.SelectedIndexChanged += selectedHandler;
                 }
             }
         }
@@ -2955,17 +2955,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = GroupBox50_Enter;
+                global::System.EventHandler handler = GroupBox50_Enter;
                 global::System.Windows.Forms.GroupBox control = _GroupBox50;
                 if (control != null)
                 {
-                    control.Enter -= value2;
+                    control.Enter -= handler;
                 }
                 _GroupBox50 = value;
                 control = _GroupBox50;
                 if (control != null)
                 {
-                    control.Enter += value2;
+                    control.Enter += handler;
                 }
             }
         }
@@ -2976,17 +2976,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = PictureBox1_Click;
+                global::System.EventHandler handler = PictureBox1_Click;
                 global::System.Windows.Forms.PictureBox control = _PictureBox1;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _PictureBox1 = value;
                 control = _PictureBox1;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -2997,17 +2997,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button82_Click;
+                global::System.EventHandler handler = Button82_Click;
                 global::System.Windows.Forms.Button control = _Button82;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button82 = value;
                 control = _Button82;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }
@@ -3018,17 +3018,17 @@ namespace TalneDex
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
-                global::System.EventHandler value2 = Button94_Click;
+                global::System.EventHandler handler = Button94_Click;
                 global::System.Windows.Forms.Button control = _Button94;
                 if (control != null)
                 {
-                    control.Click -= value2;
+                    control.Click -= handler;
                 }
                 _Button94 = value;
                 control = _Button94;
                 if (control != null)
                 {
-                    control.Click += value2;
+                    control.Click += handler;
                 }
             }
         }

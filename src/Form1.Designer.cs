@@ -38,18 +38,18 @@ namespace TalneDex
             set
             {
                 global::System.EventHandler handler = CheckBox15_CheckedChanged;
-                var temp = _CheckBox15;
-                if (temp != null)
+                var checkBox = _CheckBox15;
+                if (checkBox != null)
                 {
-                    temp.CheckedChanged -= handler;
+                    checkBox.CheckedChanged -= handler;
                 }
 
                 _CheckBox15 = value;
 
-                temp = _CheckBox15;
-                if (temp != null)
+                checkBox = _CheckBox15;
+                if (checkBox != null)
                 {
-                    temp.CheckedChanged += handler;
+                    checkBox.CheckedChanged += handler;
                 }
             }
         }
@@ -298,18 +298,18 @@ namespace TalneDex
             set
             {
                 global::System.EventHandler handler = TextBox47_TextChanged;
-                var temp = _TextBox47;
-                if (temp != null)
+                var textBox = _TextBox47;
+                if (textBox != null)
                 {
-                    temp.TextChanged -= handler;
+                    textBox.TextChanged -= handler;
                 }
 
                 _TextBox47 = value;
 
-                temp = _TextBox47;
-                if (temp != null)
+                textBox = _TextBox47;
+                if (textBox != null)
                 {
-                    temp.TextChanged += handler;
+                    textBox.TextChanged += handler;
                 }
             }
         }
@@ -428,18 +428,18 @@ namespace TalneDex
             set
             {
                 global::System.EventHandler handler = TextBox46_TextChanged;
-                var temp = _TextBox46;
-                if (temp != null)
+                var textBox = _TextBox46;
+                if (textBox != null)
                 {
-                    temp.TextChanged -= handler;
+                    textBox.TextChanged -= handler;
                 }
 
                 _TextBox46 = value;
 
-                temp = _TextBox46;
-                if (temp != null)
+                textBox = _TextBox46;
+                if (textBox != null)
                 {
-                    temp.TextChanged += handler;
+                    textBox.TextChanged += handler;
                 }
             }
         }
@@ -610,18 +610,18 @@ namespace TalneDex
             set
             {
                 global::System.EventHandler handler = TextBox45_TextChanged;
-                var temp = _TextBox45;
-                if (temp != null)
+                var textBox = _TextBox45;
+                if (textBox != null)
                 {
-                    temp.TextChanged -= handler;
+                    textBox.TextChanged -= handler;
                 }
 
                 _TextBox45 = value;
 
-                temp = _TextBox45;
-                if (temp != null)
+                textBox = _TextBox45;
+                if (textBox != null)
                 {
-                    temp.TextChanged += handler;
+                    textBox.TextChanged += handler;
                 }
             }
         }
@@ -675,17 +675,17 @@ namespace TalneDex
             set
             {
                 global::System.EventHandler handler = TextBox30_TextChanged;
-                var temp = _TextBox30;
-                if (temp != null)
+                var textBox = _TextBox30;
+                if (textBox != null)
                 {
-                    temp.TextChanged -= handler;
+                    textBox.TextChanged -= handler;
                 }
                 _TextBox30 = value;
 
-                temp = _TextBox30;
-                if (temp != null)
+                textBox = _TextBox30;
+                if (textBox != null)
                 {
-                    temp.TextChanged += handler;
+                    textBox.TextChanged += handler;
                 }
             }
         }

@@ -209,11 +209,11 @@ namespace TalneDex
 				// The handler is detached from the old check box before the field is replaced, so
 				// assigning a new control leaves no live handler on the old one, and assigning the
 				// same control twice still leaves exactly one subscription.
-				EventHandler value2 = SideStandCB_CheckedChanged;
+				EventHandler handler = SideStandCB_CheckedChanged;
 				CheckBox sideStandCB = _SideStandCB;
 				if (sideStandCB != null)
 				{
-					sideStandCB.CheckedChanged -= value2;
+					sideStandCB.CheckedChanged -= handler;
 				}
 				// The field must be updated before the handler is attached, because the attach
 				// step reads the field back; swapping these steps would wire the handler to the
@@ -224,7 +224,7 @@ namespace TalneDex
 				// throwing; a later non-null assignment wires it again.
 				if (sideStandCB != null)
 				{
-					sideStandCB.CheckedChanged += value2;
+					sideStandCB.CheckedChanged += handler;
 				}
 			}
 		}
@@ -241,17 +241,17 @@ namespace TalneDex
 				// Same detach-then-attach order as the side stand box: changing the gear check
 				// box's Checked state runs GearCB_CheckedChanged only while this property holds
 				// that control.
-				EventHandler value2 = GearCB_CheckedChanged;
+				EventHandler handler = GearCB_CheckedChanged;
 				CheckBox gearCB = _GearCB;
 				if (gearCB != null)
 				{
-					gearCB.CheckedChanged -= value2;
+					gearCB.CheckedChanged -= handler;
 				}
 				_GearCB = value;
 				gearCB = _GearCB;
 				if (gearCB != null)
 				{
-					gearCB.CheckedChanged += value2;
+					gearCB.CheckedChanged += handler;
 				}
 			}
 		}
@@ -337,17 +337,17 @@ namespace TalneDex
 				// The kill switch check box follows the same rule. Handlers are attached only
 				// through this setter, so assigning the backing field directly would leave the box
 				// without its CheckedChanged handler.
-				EventHandler value2 = KillSWCB_CheckedChanged;
+				EventHandler handler = KillSWCB_CheckedChanged;
 				CheckBox killSWCB = _KillSWCB;
 				if (killSWCB != null)
 				{
-					killSWCB.CheckedChanged -= value2;
+					killSWCB.CheckedChanged -= handler;
 				}
 				_KillSWCB = value;
 				killSWCB = _KillSWCB;
 				if (killSWCB != null)
 				{
-					killSWCB.CheckedChanged += value2;
+					killSWCB.CheckedChanged += handler;
 				}
 			}
 		}
@@ -376,17 +376,17 @@ namespace TalneDex
 			{
 				// Button77 is bound to Button77_Click_1, not a handler of the plain name. Renaming
 				// either side breaks the binding at compile time rather than silently.
-				EventHandler value2 = Button77_Click_1;
+				EventHandler handler = Button77_Click_1;
 				Button button = _Button77;
 				if (button != null)
 				{
-					button.Click -= value2;
+					button.Click -= handler;
 				}
 				_Button77 = value;
 				button = _Button77;
 				if (button != null)
 				{
-					button.Click += value2;
+					button.Click += handler;
 				}
 			}
 		}
@@ -431,17 +431,17 @@ namespace TalneDex
 				// pair raises CheckedChanged on both buttons: the one turning off and the one
 				// turning on. Each handler runs once per switch, so a handler that acts on every
 				// call, not only when its button becomes checked, runs for both.
-				EventHandler value2 = FAN2Off_CheckedChanged;
-				RadioButton fAN2Off = _FAN2Off;
-				if (fAN2Off != null)
+				EventHandler handler = FAN2Off_CheckedChanged;
+				RadioButton fan2Off = _FAN2Off;
+				if (fan2Off != null)
 				{
-					fAN2Off.CheckedChanged -= value2;
+					fan2Off.CheckedChanged -= handler;
 				}
 				_FAN2Off = value;
-				fAN2Off = _FAN2Off;
-				if (fAN2Off != null)
+				fan2Off = _FAN2Off;
+				if (fan2Off != null)
 				{
-					fAN2Off.CheckedChanged += value2;
+					fan2Off.CheckedChanged += handler;
 				}
 			}
 		}
@@ -457,17 +457,17 @@ namespace TalneDex
 			{
 				// The On button of the second fan pair is wired separately from its Off button.
 				// Both must stay wired for either state change to be seen.
-				EventHandler value2 = FAN2ON_CheckedChanged;
-				RadioButton fAN2ON = _FAN2ON;
-				if (fAN2ON != null)
+				EventHandler handler = FAN2ON_CheckedChanged;
+				RadioButton fan2On = _FAN2ON;
+				if (fan2On != null)
 				{
-					fAN2ON.CheckedChanged -= value2;
+					fan2On.CheckedChanged -= handler;
 				}
 				_FAN2ON = value;
-				fAN2ON = _FAN2ON;
-				if (fAN2ON != null)
+				fan2On = _FAN2ON;
+				if (fan2On != null)
 				{
-					fAN2ON.CheckedChanged += value2;
+					fan2On.CheckedChanged += handler;
 				}
 			}
 		}
@@ -497,17 +497,17 @@ namespace TalneDex
 				// Fan1Off and Fan1On follow the same pair rule as the second fan. Their handler
 				// names use different casing from the FAN2 pair, so search for each name as
 				// written.
-				EventHandler value2 = Fan1Off_CheckedChanged;
+				EventHandler handler = Fan1Off_CheckedChanged;
 				RadioButton fan1Off = _Fan1Off;
 				if (fan1Off != null)
 				{
-					fan1Off.CheckedChanged -= value2;
+					fan1Off.CheckedChanged -= handler;
 				}
 				_Fan1Off = value;
 				fan1Off = _Fan1Off;
 				if (fan1Off != null)
 				{
-					fan1Off.CheckedChanged += value2;
+					fan1Off.CheckedChanged += handler;
 				}
 			}
 		}
@@ -521,17 +521,17 @@ namespace TalneDex
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = Fan1On_CheckedChanged;
+				EventHandler handler = Fan1On_CheckedChanged;
 				RadioButton fan1On = _Fan1On;
 				if (fan1On != null)
 				{
-					fan1On.CheckedChanged -= value2;
+					fan1On.CheckedChanged -= handler;
 				}
 				_Fan1On = value;
 				fan1On = _Fan1On;
 				if (fan1On != null)
 				{
-					fan1On.CheckedChanged += value2;
+					fan1On.CheckedChanged += handler;
 				}
 			}
 		}
@@ -560,17 +560,17 @@ namespace TalneDex
 			{
 				// The lamp pair is wired the same way as the fan pairs. Only the button whose
 				// property was set through this setter raises the handler.
-				EventHandler value2 = LampOff_CheckedChanged;
+				EventHandler handler = LampOff_CheckedChanged;
 				RadioButton lampOff = _LampOff;
 				if (lampOff != null)
 				{
-					lampOff.CheckedChanged -= value2;
+					lampOff.CheckedChanged -= handler;
 				}
 				_LampOff = value;
 				lampOff = _LampOff;
 				if (lampOff != null)
 				{
-					lampOff.CheckedChanged += value2;
+					lampOff.CheckedChanged += handler;
 				}
 			}
 		}
@@ -584,17 +584,17 @@ namespace TalneDex
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = LampOn_CheckedChanged;
+				EventHandler handler = LampOn_CheckedChanged;
 				RadioButton lampOn = _LampOn;
 				if (lampOn != null)
 				{
-					lampOn.CheckedChanged -= value2;
+					lampOn.CheckedChanged -= handler;
 				}
 				_LampOn = value;
 				lampOn = _LampOn;
 				if (lampOn != null)
 				{
-					lampOn.CheckedChanged += value2;
+					lampOn.CheckedChanged += handler;
 				}
 			}
 		}
@@ -622,18 +622,18 @@ namespace TalneDex
 			set
 			{
 				// The temperature warning pair is wired the same way. Removing one side of the
-				// pair stops that state from being reported.
-				EventHandler value2 = TempOff_CheckedChanged;
+				// pair stops that command from being sent.
+				EventHandler handler = TempOff_CheckedChanged;
 				RadioButton tempOff = _TempOff;
 				if (tempOff != null)
 				{
-					tempOff.CheckedChanged -= value2;
+					tempOff.CheckedChanged -= handler;
 				}
 				_TempOff = value;
 				tempOff = _TempOff;
 				if (tempOff != null)
 				{
-					tempOff.CheckedChanged += value2;
+					tempOff.CheckedChanged += handler;
 				}
 			}
 		}
@@ -647,17 +647,17 @@ namespace TalneDex
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = TempOn_CheckedChanged;
+				EventHandler handler = TempOn_CheckedChanged;
 				RadioButton tempOn = _TempOn;
 				if (tempOn != null)
 				{
-					tempOn.CheckedChanged -= value2;
+					tempOn.CheckedChanged -= handler;
 				}
 				_TempOn = value;
 				tempOn = _TempOn;
 				if (tempOn != null)
 				{
-					tempOn.CheckedChanged += value2;
+					tempOn.CheckedChanged += handler;
 				}
 			}
 		}
@@ -687,17 +687,17 @@ namespace TalneDex
 				// The canister valve pair follows the same rule. The handler is detached from the
 				// old control and the field updated before the handler is attached, as in every
 				// wiring setter here.
-				EventHandler value2 = CanisterOff_CheckedChanged;
+				EventHandler handler = CanisterOff_CheckedChanged;
 				RadioButton canisterOff = _CanisterOff;
 				if (canisterOff != null)
 				{
-					canisterOff.CheckedChanged -= value2;
+					canisterOff.CheckedChanged -= handler;
 				}
 				_CanisterOff = value;
 				canisterOff = _CanisterOff;
 				if (canisterOff != null)
 				{
-					canisterOff.CheckedChanged += value2;
+					canisterOff.CheckedChanged += handler;
 				}
 			}
 		}
@@ -711,17 +711,17 @@ namespace TalneDex
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = CanisterOn_CheckedChanged;
+				EventHandler handler = CanisterOn_CheckedChanged;
 				RadioButton canisterOn = _CanisterOn;
 				if (canisterOn != null)
 				{
-					canisterOn.CheckedChanged -= value2;
+					canisterOn.CheckedChanged -= handler;
 				}
 				_CanisterOn = value;
 				canisterOn = _CanisterOn;
 				if (canisterOn != null)
 				{
-					canisterOn.CheckedChanged += value2;
+					canisterOn.CheckedChanged += handler;
 				}
 			}
 		}
@@ -763,17 +763,17 @@ namespace TalneDex
 			{
 				// The oil warning pair follows the same rule. OilOff and OilOn each have their own
 				// handler.
-				EventHandler value2 = OilOff_CheckedChanged;
+				EventHandler handler = OilOff_CheckedChanged;
 				RadioButton oilOff = _OilOff;
 				if (oilOff != null)
 				{
-					oilOff.CheckedChanged -= value2;
+					oilOff.CheckedChanged -= handler;
 				}
 				_OilOff = value;
 				oilOff = _OilOff;
 				if (oilOff != null)
 				{
-					oilOff.CheckedChanged += value2;
+					oilOff.CheckedChanged += handler;
 				}
 			}
 		}
@@ -787,17 +787,17 @@ namespace TalneDex
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = OilOn_CheckedChanged;
+				EventHandler handler = OilOn_CheckedChanged;
 				RadioButton oilOn = _OilOn;
 				if (oilOn != null)
 				{
-					oilOn.CheckedChanged -= value2;
+					oilOn.CheckedChanged -= handler;
 				}
 				_OilOn = value;
 				oilOn = _OilOn;
 				if (oilOn != null)
 				{
-					oilOn.CheckedChanged += value2;
+					oilOn.CheckedChanged += handler;
 				}
 			}
 		}
@@ -908,17 +908,17 @@ namespace TalneDex
 			{
 				// Button78 and Button79 are action buttons. Their Click handlers are attached only
 				// when a control is assigned through these properties.
-				EventHandler value2 = Button78_Click;
+				EventHandler handler = Button78_Click;
 				Button button = _Button78;
 				if (button != null)
 				{
-					button.Click -= value2;
+					button.Click -= handler;
 				}
 				_Button78 = value;
 				button = _Button78;
 				if (button != null)
 				{
-					button.Click += value2;
+					button.Click += handler;
 				}
 			}
 		}
@@ -932,17 +932,17 @@ namespace TalneDex
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = Button79_Click;
+				EventHandler handler = Button79_Click;
 				Button button = _Button79;
 				if (button != null)
 				{
-					button.Click -= value2;
+					button.Click -= handler;
 				}
 				_Button79 = value;
 				button = _Button79;
 				if (button != null)
 				{
-					button.Click += value2;
+					button.Click += handler;
 				}
 			}
 		}

@@ -8,8 +8,8 @@ namespace TalneDex
     public partial class Form1 : Form
     {
         /// <summary>
-        /// Container for the form's non-visual components, such as the timers, the notify icon and
-        /// the tooltip. Designer code usually adds them here so they can be disposed together with
+        /// Container for the form's non-visual components, such as the serial port and the timers.
+        /// Designer code usually adds them here so they can be disposed together with
         /// the form.
         /// </summary>
         private System.ComponentModel.IContainer components;
